@@ -1,0 +1,52 @@
+Partial Class MohasebehShakhesha
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents btnVaznIdehal As System.Windows.Forms.Button
+    Friend WithEvents btnTodeyeBadan As System.Windows.Forms.Button
+    Friend WithEvents btnCharbyeBAdan As System.Windows.Forms.Button
+    Friend WithEvents btnMasrafKalory As System.Windows.Forms.Button
+    Friend WithEvents btnTodeyeAzoleh As System.Windows.Forms.Button
+    Friend WithEvents btnTaeinJoseh As System.Windows.Forms.Button
+    Friend WithEvents PanelVaznIdehal As System.Windows.Forms.Panel
+    Friend WithEvents lblVaznKarbar As System.Windows.Forms.Label
+    Friend WithEvents btnMohasebehAval As System.Windows.Forms.Button
+    Friend WithEvents cboJensiatAval As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtGhadAval As System.Windows.Forms.TextBox
+    Friend WithEvents txtGhadDovom As System.Windows.Forms.TextBox
+    Friend WithEvents btnMohasebehDovom As System.Windows.Forms.Button
+    Friend WithEvents cboJensiatDovom As System.Windows.Forms.ComboBox
+    Friend WithEvents txtGhadBroka As System.Windows.Forms.TextBox
+    Friend WithEvents btnMohasebehBroka As System.Windows.Forms.Button
+    Friend WithEvents cboJensiatBroka As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelCharbyBadan As System.Windows.Forms.Panel
+    Friend WithEvents lblVaznCharby As System.Windows.Forms.Label
+    Friend WithEvents lblNeveshteyVaznCharby As System.Windows.Forms.Label
+    Friend WithEvents lblDarsadCharby As System.Windows.Forms.Label
+    Friend WithEvents btnVaznCharbyBadan2 As System.Windows.Forms.Button
+    Friend WithEvents cboJensiat2CharbyBadan As System.Windows.Forms.ComboBox
+    Friend WithEvents txtVazn2CharbyBadan As System.Windows.Forms.TextBox
+    Friend WithEvents txtGhadCharbyBadan As System.Windows.Forms.TextBox
+    Friend WithEvents txtSen As System.Windows.Forms.TextBox
+    Friend WithEvents cboJensiat1CharbyBadan As System.Windows.Forms.ComboBox
+    Friend WithEvents txtVazn1CharbyBadan As System.Windows.Forms.TextBox
+    Friend WithEvents btnVaznCharbyBadan1 As System.Windows.Forms.Button
+    Friend WithEvents txtDorKamarCharbyBadan As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents PanelTodeyeBadan As System.Windows.Forms.Panel
+    Friend WithEvents lblTosiehBarayBMI As System.Windows.Forms.Label
+    Friend WithEvents lblBMI As System.Windows.Forms.Label
+    Friend WithEvents txtVaznBMI As System.Windows.Forms.TextBox
+    Friend WithEvents btnMohasebehTodeyBadan As System.Windows.Forms.Button
+    Friend WithEvents txtGhadBMI As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents PanelMasrafKalory As System.Windows.Forms.Panel
+    Friend WithEvents lblMasrafKaloriRozaneh As System.Windows.Forms.Label
+End Class
