@@ -67,7 +67,7 @@ Public Class FehrestMataleb
                     ' titles are distinct. Unfilled slots are still Nothing and never match a
                     ' drawn value.
                     Do
-                        BarnamePish = RandomSelect(1, Tedad)
+                        BarnamePish = RandomSelect(Tedad, 1)
                         Me.Text = BarnamePish
                     Loop While Array.IndexOf(ArrSharhayMinCurs, BarnamePish) <> -1
                     ArrSharhayMinCurs(i) = BarnamePish
