@@ -24,7 +24,7 @@ Public Class BeRoozResan
             NamKetabhayMojod = Nothing
         Else
             For Each Result As String In searchResults
-                FileSplited = Split(Result, "\")
+                FileSplited = Split(Result.Replace("/", "\"), "\")
                 NamFile = Mid(FileSplited(UBound(FileSplited)), 1, Len(FileSplited(UBound(FileSplited))) - 4)
                 NamKetabhayMojod &= "'" & NamFile & "',"
             Next
@@ -35,7 +35,7 @@ Public Class BeRoozResan
             NamAzmoonhayMojod = Nothing
         Else
             For Each Result As String In searchResults
-                FileSplited = Split(Result, "\")
+                FileSplited = Split(Result.Replace("/", "\"), "\")
                 NamFile = Mid(FileSplited(UBound(FileSplited)), 1, Len(FileSplited(UBound(FileSplited))) - 4)
                 NamAzmoonhayMojod &= "'" & NamFile & "',"
             Next

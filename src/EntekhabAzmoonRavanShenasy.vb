@@ -82,7 +82,7 @@ Public Class EntekhabAzmoonRavanShenasy
         Dim NamRoot As String
 
         For Each PathXml As String In searchResults
-            Path = Split(PathXml, "\")
+            Path = Split(PathXml.Replace("/", "\"), "\")
             ' The root element name is the file name minus its last 4 characters, e.g. "Beck.xml"
             ' gives "Beck". Each file's root element must carry that name.
             NamRoot = Mid(Path(UBound(Path, 1)), 1, Len(Path(UBound(Path, 1))) - 4)

@@ -36,7 +36,7 @@ Public Class EntekhabKetab
         lstKetab.Items.Clear()
         txtJostejoo.AutoCompleteCustomSource.Clear()
         For Each item As String In searchResults
-            Lecelotor = Split(item, "\")
+            Lecelotor = Split(item.Replace("/", "\"), "\")
             ' Strips the last four characters (the ".xml" extension), so "Golha.xml" gives
             ' "Golha". This name is also the root element of the file, as the node paths below
             ' show.

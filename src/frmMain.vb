@@ -46,6 +46,8 @@ Public Class frmMain
     ''' window disappears when the animation ends. An unknown effect name does nothing.
     ''' </summary>
     Private Sub Animate(ByVal NoveEffect As String, ByVal Start As Boolean, Optional ByVal ModatZaman As Integer = 1000)
+        ' Where user32.dll has no AnimateWindow (Mono), the call fails and the window just changes.
+        On Error Resume Next
         Select Case NoveEffect
             Case "AzRastBeChap"
                 If Start = True Then
