@@ -38,7 +38,7 @@ Public Class NamayeshMataleb
         ChidanMatn()
         TanzimBackMatn()
         btnAfzodanBeAlaghehMandyha.Enabled = lblOnvanMaghaleh.Text <> "" AndAlso _
-            (My.Settings.AlaghehMandyha Is Nothing OrElse Not My.Settings.AlaghehMandyha.Contains(MaghalehAlaghehMandy()))
+            Not My.Settings.AlaghehMandyha.Contains(MaghalehAlaghehMandy())
     End Sub
 
     ''' <summary>
@@ -100,9 +100,6 @@ Public Class NamayeshMataleb
     End Function
 
     Private Sub btnAfzodanBeAlaghehMandyha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAfzodanBeAlaghehMandyha.Click
-        If My.Settings.AlaghehMandyha Is Nothing Then
-            My.Settings.AlaghehMandyha = New System.Collections.Specialized.StringCollection()
-        End If
         Dim Maghaleh As String = MaghalehAlaghehMandy()
         If Not My.Settings.AlaghehMandyha.Contains(Maghaleh) Then
             My.Settings.AlaghehMandyha.Add(Maghaleh)

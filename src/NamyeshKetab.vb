@@ -77,8 +77,7 @@ Public Class NamyeshKetab
     Private Sub rBtnSetareh_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rBtn1Setareh.CheckedChanged, rBtn2Setareh.CheckedChanged, rBtn3Setareh.CheckedChanged
         If DarHalAmadehSazi Or CType(sender, RadioButton).Checked = False Then Exit Sub
 
-        ' Taken out of all three, so the story sits on one shelf only, once. The collections are
-        ' assigned back, not changed in place, since Mono saves only assigned settings.
+        ' Taken out of all three, so the story sits on one shelf only, once.
         My.Settings.Ketab1Setareh = BedoonInDastanak(My.Settings.Ketab1Setareh)
         My.Settings.Ketab2Setareh = BedoonInDastanak(My.Settings.Ketab2Setareh)
         My.Settings.Ketab3Setareh = BedoonInDastanak(My.Settings.Ketab3Setareh)

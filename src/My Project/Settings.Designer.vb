@@ -120,6 +120,17 @@ Namespace My
             End Set
         End Property
 
+        ''' <summary>
+        ''' Mono writes back only the values that were assigned, so lists changed in place (Add,
+        ''' RemoveAt) are assigned again before saving.
+        ''' </summary>
+        Public Overrides Sub Save()
+            For Each Meghdar As Global.System.Configuration.SettingsPropertyValue In PropertyValues
+                Meghdar.PropertyValue = Meghdar.PropertyValue
+            Next
+            MyBase.Save()
+        End Sub
+
         ' An empty StringCollection, as the settings designer writes it.
         Private Const Khali As String = "<?xml version=""1.0"" encoding=""utf-16""?>" & vbCrLf & _
             "<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />"
