@@ -106,7 +106,7 @@ Partial Public Class MohasebehShakhesha
         ' whole box rather than only the last character.
         If txtGhadAval.Text = "قد (سانتی متر)" Then Exit Sub
 
-        If Not IsNumeric(txtGhadAval.Text) Then txtGhadAval.Text = Nothing
+        If Not IsNumeric(txtGhadAval.Text) Then txtGhadAval.Text = ""
 
     End Sub
 
@@ -153,7 +153,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtGhadDovom.Text = "قد (سانتی متر)" Then Exit Sub
 
-        If Not IsNumeric(txtGhadDovom.Text) Then txtGhadDovom.Text = Nothing
+        If Not IsNumeric(txtGhadDovom.Text) Then txtGhadDovom.Text = ""
 
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class MohasebehShakhesha
     Private Sub txtGhadBroka_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGhadBroka.TextChanged
 
         If txtGhadBroka.Text = "قد (سانتی متر)" Then Exit Sub
-        If Not IsNumeric(txtGhadBroka.Text) Then txtGhadBroka.Text = Nothing
+        If Not IsNumeric(txtGhadBroka.Text) Then txtGhadBroka.Text = ""
 
     End Sub
 
@@ -278,7 +278,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtGhadBMI.Text = "قد (سانتی متر)" Then Exit Sub
 
-        If Not IsNumeric(txtGhadBMI.Text) Then txtGhadBMI.Text = Nothing
+        If Not IsNumeric(txtGhadBMI.Text) Then txtGhadBMI.Text = ""
 
     End Sub
 
@@ -290,7 +290,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtVaznBMI.Text = "وزن (کیلوگرم)" Then Exit Sub
 
-        If Not IsNumeric(txtVaznBMI.Text) Then txtVaznBMI.Text = Nothing
+        If Not IsNumeric(txtVaznBMI.Text) Then txtVaznBMI.Text = ""
 
     End Sub
 
@@ -305,7 +305,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtDorKamarCharbyBadan.Text = "دور کمر (سانتی متر)" Then Exit Sub
 
-        If Not IsNumeric(txtDorKamarCharbyBadan.Text) Then txtDorKamarCharbyBadan.Text = Nothing
+        If Not IsNumeric(txtDorKamarCharbyBadan.Text) Then txtDorKamarCharbyBadan.Text = ""
 
     End Sub
 
@@ -317,7 +317,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtVazn1CharbyBadan.Text = "وزن (کیلوگرم)" Then Exit Sub
 
-        If Not IsNumeric(txtVazn1CharbyBadan.Text) Then txtVazn1CharbyBadan.Text = Nothing
+        If Not IsNumeric(txtVazn1CharbyBadan.Text) Then txtVazn1CharbyBadan.Text = ""
 
     End Sub
 
@@ -367,7 +367,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtVazn2CharbyBadan.Text = "وزن (کیلوگرم)" Then Exit Sub
 
-        If Not IsNumeric(txtVazn2CharbyBadan.Text) Then txtVazn2CharbyBadan.Text = Nothing
+        If Not IsNumeric(txtVazn2CharbyBadan.Text) Then txtVazn2CharbyBadan.Text = ""
 
     End Sub
 
@@ -499,7 +499,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtSen.Text = "سن" Then Exit Sub
 
-        If Not IsNumeric(txtSen.Text) Then txtSen.Text = Nothing
+        If Not IsNumeric(txtSen.Text) Then txtSen.Text = ""
 
     End Sub
 
@@ -511,7 +511,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtGhadCharbyBadan.Text = "قد (سانتی متر)" Then Exit Sub
 
-        If Not IsNumeric(txtGhadCharbyBadan.Text) Then txtGhadCharbyBadan.Text = Nothing
+        If Not IsNumeric(txtGhadCharbyBadan.Text) Then txtGhadCharbyBadan.Text = ""
 
     End Sub
 
@@ -523,7 +523,7 @@ Partial Public Class MohasebehShakhesha
 
     Private Sub txtSenMasrafKaolry_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSenMasrafKaolry.TextChanged
         If txtSenMasrafKaolry.Text = "سن" Then Exit Sub
-        If Not IsNumeric(txtSenMasrafKaolry.Text) Then txtSenMasrafKaolry.Text = Nothing
+        If Not IsNumeric(txtSenMasrafKaolry.Text) Then txtSenMasrafKaolry.Text = ""
     End Sub
 
     Private Sub txtGhadMasrafKalory_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGhadMasrafKalory.GotFocus
@@ -534,7 +534,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtGhadMasrafKalory.Text = "قد (سانتی متر)" Then Exit Sub
 
-        If Not IsNumeric(txtGhadMasrafKalory.Text) Then txtGhadMasrafKalory.Text = Nothing
+        If Not IsNumeric(txtGhadMasrafKalory.Text) Then txtGhadMasrafKalory.Text = ""
 
     End Sub
 
@@ -546,7 +546,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtVAznMasrafKalory.Text = "وزن (کیلوگرم)" Then Exit Sub
 
-        If Not IsNumeric(txtVAznMasrafKalory.Text) Then txtVAznMasrafKalory.Text = Nothing
+        If Not IsNumeric(txtVAznMasrafKalory.Text) Then txtVAznMasrafKalory.Text = ""
 
     End Sub
 
@@ -577,12 +577,12 @@ Partial Public Class MohasebehShakhesha
 
             ' Zan is True, so combo index 0 (passed as True) gets the 13.7 / 5 / 6.8 / 66
             ' coefficients. For age 30, 70 kg and 175 cm: 959 + 875 - 204 + 66 = 1696. The other
-            ' branch gives 672 + 315 - 141 + 65 = 911.
+            ' branch gives 672 + 315 - 141 + 655 = 1501.
             Case Zan
                 MasrafKalory = 13.7 * Vazn + (5 * Ghad - 6.8 * Sen) + 66
 
             Case Not Zan
-                MasrafKalory = 9.6 * Vazn + (1.8 * Ghad - 4.7 * Sen) + 65
+                MasrafKalory = 9.6 * Vazn + (1.8 * Ghad - 4.7 * Sen) + 655
 
         End Select
 
@@ -606,7 +606,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtVazn1TodeyeAzoleh.Text = "وزن (کیلوگرم)" Then Exit Sub
 
-        If Not IsNumeric(txtVazn1TodeyeAzoleh.Text) Then txtVazn1TodeyeAzoleh.Text = Nothing
+        If Not IsNumeric(txtVazn1TodeyeAzoleh.Text) Then txtVazn1TodeyeAzoleh.Text = ""
 
     End Sub
 
@@ -618,7 +618,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtDorKamarTodeyeAzoleh.Text = "دور کمر (سانتی متر)" Then Exit Sub
 
-        If Not IsNumeric(txtDorKamarTodeyeAzoleh.Text) Then txtDorKamarTodeyeAzoleh.Text = Nothing
+        If Not IsNumeric(txtDorKamarTodeyeAzoleh.Text) Then txtDorKamarTodeyeAzoleh.Text = ""
 
     End Sub
 
@@ -630,7 +630,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtVazn2TodeyeAzoleh.Text = "وزن (کیلوگرم)" Then Exit Sub
 
-        If Not IsNumeric(txtVazn2TodeyeAzoleh.Text) Then txtVazn2TodeyeAzoleh.Text = Nothing
+        If Not IsNumeric(txtVazn2TodeyeAzoleh.Text) Then txtVazn2TodeyeAzoleh.Text = ""
 
     End Sub
 
@@ -642,7 +642,7 @@ Partial Public Class MohasebehShakhesha
 
         If txtGhad1TodeyeAzoleh.Text = "قد (سانتی متر)" Then Exit Sub
 
-        If Not IsNumeric(txtGhad1TodeyeAzoleh.Text) Then txtGhad1TodeyeAzoleh.Text = Nothing
+        If Not IsNumeric(txtGhad1TodeyeAzoleh.Text) Then txtGhad1TodeyeAzoleh.Text = ""
 
     End Sub
 

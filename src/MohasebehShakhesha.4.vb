@@ -28,7 +28,7 @@ Partial Public Class MohasebehShakhesha
         ' The hint text is the one non-numeric value allowed to stay; any keystroke that makes the
         ' text non-numeric clears the whole field, not just the last character.
         If txtVazn3TodeyeAzolehSathBadan.Text = "وزن (کیلوگرم)" Then Return
-        If Not IsNumeric(txtVazn3TodeyeAzolehSathBadan.Text) Then txtVazn3TodeyeAzolehSathBadan.Text = Nothing
+        If Not IsNumeric(txtVazn3TodeyeAzolehSathBadan.Text) Then txtVazn3TodeyeAzolehSathBadan.Text = ""
     End Sub
 
     Private Sub txtGhad3TodeyeAzolehSathBadan_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGhad3TodeyeAzolehSathBadan.GotFocus
@@ -39,7 +39,7 @@ Partial Public Class MohasebehShakhesha
 
     Private Sub txtGhad3TodeyeAzolehSathBadan_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGhad3TodeyeAzolehSathBadan.TextChanged
         If txtGhad3TodeyeAzolehSathBadan.Text = "قد (سانتی متر)" Then Return
-        If Not IsNumeric(txtGhad3TodeyeAzolehSathBadan.Text) Then txtGhad3TodeyeAzolehSathBadan.Text = Nothing
+        If Not IsNumeric(txtGhad3TodeyeAzolehSathBadan.Text) Then txtGhad3TodeyeAzolehSathBadan.Text = ""
     End Sub
 
     Private Sub btnMohasebehTodeyeAzoleh1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehTodeyeAzoleh1.Click
@@ -120,10 +120,10 @@ Partial Public Class MohasebehShakhesha
         Dim OmumiGhad As Single = txtGhad3TodeyeAzolehSathBadan.Text
 
         Dim Sath As Single = 0
-        ' Height is raised to 0.725 and weight to 0.425; CInt then rounds the area to a whole
-        ' number.
-        Sath = (OmumiGhad ^ 0.725) * (OmumiVazn ^ 0.425) * 0.20247
-        lblJavabTodeyeAzolehSathBadan.Text = "مساحت سطح بدن شما برابر " & CInt(Sath) & " می باشد"
+        ' Height in metres is raised to 0.725 and weight to 0.425; the area is shown to two
+        ' decimals.
+        Sath = ((OmumiGhad / 100) ^ 0.725) * (OmumiVazn ^ 0.425) * 0.20247
+        lblJavabTodeyeAzolehSathBadan.Text = "مساحت سطح بدن شما برابر " & Math.Round(Sath, 2) & " می باشد"
         If lblJavabTodeyeAzolehSathBadan.Visible = False Then lblJavabTodeyeAzolehSathBadan.Visible = True
 
         Sath = 0
@@ -141,7 +141,7 @@ Partial Public Class MohasebehShakhesha
 
     Private Sub txtGhadTaeinJoseh_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGhadTaeinJoseh.TextChanged
         If txtGhadTaeinJoseh.Text = "قد (سانتی متر)" Then Return
-        If Not IsNumeric(txtGhadTaeinJoseh.Text) Then txtGhadTaeinJoseh.Text = Nothing
+        If Not IsNumeric(txtGhadTaeinJoseh.Text) Then txtGhadTaeinJoseh.Text = ""
     End Sub
 
     Private Sub txtMochDastTaeinJoseh_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMochDastTaeinJoseh.GotFocus
@@ -150,7 +150,7 @@ Partial Public Class MohasebehShakhesha
 
     Private Sub txtMochDastTaeinJoseh_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMochDastTaeinJoseh.TextChanged
         If txtMochDastTaeinJoseh.Text = "مچ دست (سانتی متر)" Then Return
-        If Not IsNumeric(txtMochDastTaeinJoseh.Text) Then txtMochDastTaeinJoseh.Text = Nothing
+        If Not IsNumeric(txtMochDastTaeinJoseh.Text) Then txtMochDastTaeinJoseh.Text = ""
     End Sub
 
     Private Sub btnMohasebehTaeinJoseh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehTaeinJoseh.Click
