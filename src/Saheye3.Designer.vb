@@ -108,6 +108,7 @@ Partial Class Saheye3
         Me.Controls.Add(Me.EntekhabKetab1)
         Me.Controls.Add(Me.NamyeshKetab1)
         Me.Controls.Add(Me.Tab1)
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.Name = "Saheye3"
         Me.Size = New System.Drawing.Size(496, 288)
         Me.ResumeLayout(False)
