@@ -129,6 +129,9 @@ Public Class Alaghemandyha
   End Sub
 
   Private Sub cboJostejoo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboJostejoo.TextChanged
+    ' Mono sets SelectedIndex, then this text, then highlights the picked item; filtering now
+    ' would empty the list under that index and crash.
+    If cboJostejoo.SelectedIndex <> -1 AndAlso cboJostejoo.Text = CStr(cboJostejoo.SelectedItem) Then Exit Sub
     Dim Javab As String = Nothing
     Dim tmpItem As String = Nothing
     Dim tmpArr() As String = Nothing
