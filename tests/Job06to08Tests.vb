@@ -94,11 +94,4 @@ Public Class Job06to08Tests
     Private Shared Function RooSafheh(ByVal Safheh As Control, ByVal ctl As Control) As Boolean
         Return Safheh.RectangleToScreen(Safheh.ClientRectangle).Contains(ctl.RectangleToScreen(ctl.ClientRectangle))
     End Function
-
-    ''' <summary>
-    ''' The first number in a label's text.
-    ''' </summary>
-    Private Shared Function Adad(ByVal matn As String) As Double
-        Return CDbl(Text.RegularExpressions.Regex.Match(matn, "[0-9]+([.,][0-9]+)?").Value)
-    End Function
 End Class

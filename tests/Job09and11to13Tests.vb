@@ -185,28 +185,4 @@ Public Class Job09and11to13Tests
         OnMouseDown.Invoke(ctl, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
         OnMouseDown.Invoke(ctl, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
     End Sub
-
-    ''' <summary>
-    ''' Runs Kar, which shows a modal message box, and answers it with Javab from a timer of the
-    ''' same message loop. Returns the box's text.
-    ''' </summary>
-    Private Shared Function JavabPayam(ByVal Javab As DialogResult, ByVal Kar As Action) As String
-        Dim Matn As String = Nothing
-        Using Saat As New Timer With {.Interval = 100}
-            AddHandler Saat.Tick, Sub()
-                                      For Each Payam As Form In Application.OpenForms
-                                          If Payam.Modal Then
-                                              Saat.Stop()
-                                              Matn = Payam.Text & " " & String.Join(" ", Payam.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & Payam.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(Payam)
-                                              Payam.DialogResult = Javab
-                                              Exit For
-                                          End If
-                                      Next
-                                  End Sub
-            Saat.Start()
-            Kar()
-        End Using
-        Assert.NotNull(Matn)
-        Return Matn
-    End Function
 End Class

@@ -41,4 +41,33 @@ Module Komaki
         cbo.Text = Matn
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' The first number in a label's text.
+    ''' </summary>
+    Function Adad(ByVal matn As String) As Double
+        Return CDbl(Text.RegularExpressions.Regex.Match(matn, "[0-9]+([.,][0-9]+)?").Value)
+    End Function
+
+    ''' <summary>
+    ''' Runs Kar, which shows a modal message box, and answers it with Javab from a timer of the
+    ''' same message loop. Returns the box's text (Mono's MessageBoxForm keeps it in msgbox_text).
+    ''' </summary>
+    Function JavabPayam(ByVal Javab As DialogResult, ByVal Kar As Action) As String
+        Dim Matn As String = Nothing
+        Using Saat As New Timer With {.Interval = 50}
+            AddHandler Saat.Tick,
+                Sub()
+                    Dim Payam As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(k) k.Modal)
+                    If Payam Is Nothing Then Return
+                    Saat.Stop()
+                    Matn = CStr(Payam.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Payam))
+                    Payam.DialogResult = Javab
+                End Sub
+            Saat.Start()
+            Kar()
+        End Using
+        Assert.NotNull(Matn)
+        Return Matn
+    End Function
 End Module

@@ -216,11 +216,11 @@ Public Class MohasebatVaAzmoonRulesTests
             g.rBtn1.PerformClick()
             Klik(g.picBady)
             Assert.Equal("4/4", g.lblSoalChandom.Text)
-            Assert.Equal("لطفا به سوال 2و4 پاسخ دهید", PayamDarHengam(Sub() Klik(g.picNatijehAzmoon)))
+            Assert.Equal("لطفا به سوال 2و4 پاسخ دهید", JavabPayam(DialogResult.OK, Sub() Klik(g.picNatijehAzmoon)))
             Assert.Equal("2/4", g.lblSoalChandom.Text)
             Assert.False(g.PanelNatijehAzmoon.Visible)
             g.rBtn3.PerformClick()
-            Assert.Equal("لطفا به سوال 4 پاسخ دهید", PayamDarHengam(Sub() Klik(g.picNatijehAzmoon)))
+            Assert.Equal("لطفا به سوال 4 پاسخ دهید", JavabPayam(DialogResult.OK, Sub() Klik(g.picNatijehAzmoon)))
             Assert.Equal("4/4", g.lblSoalChandom.Text)
             g.rBtn1.PerformClick()
             Klik(g.picNatijehAzmoon)
@@ -296,35 +296,5 @@ Public Class MohasebatVaAzmoonRulesTests
         Next
         Assert.True(g.PanelNatijehAzmoon.Visible)
         Return g.lblOnvanNatijeh.Text
-    End Function
-
-    ''' <summary>
-    ''' Runs kar, closing the message box it shows (Mono's MessageBoxForm) and returning its text.
-    ''' </summary>
-    Private Shared Function PayamDarHengam(ByVal kar As Action) As String
-        Dim Payam As String = Nothing
-        Dim Zamansanj As New Timer With {.Interval = 50}
-        AddHandler Zamansanj.Tick,
-            Sub()
-                Dim Kadr As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(k) k.GetType().Name = "MessageBoxForm")
-                If Kadr Is Nothing Then Return
-                Zamansanj.Stop()
-                Payam = CStr(Kadr.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Kadr))
-                Kadr.Close()
-            End Sub
-        Zamansanj.Start()
-        Try
-            kar()
-        Finally
-            Zamansanj.Dispose()
-        End Try
-        Return Payam
-    End Function
-
-    ''' <summary>
-    ''' The first number in a label's text.
-    ''' </summary>
-    Private Shared Function Adad(ByVal matn As String) As Double
-        Return CDbl(Text.RegularExpressions.Regex.Match(matn, "[0-9]+([.,][0-9]+)?").Value)
     End Function
 End Class
