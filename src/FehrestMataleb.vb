@@ -501,26 +501,30 @@ Public Class FehrestMataleb
     End Sub
 
     ''' <summary>
-    ''' Switches the search to another subtopic file. panelBtn.Tag and NamZirTabagheh are left
-    ''' unchanged.
+    ''' Switches the search to another subtopic file and to its title in NamZirTabagheh. panelBtn.Tag
+    ''' is left unchanged.
     ''' </summary>
     Private Sub ShortcutFehrestMataleb1_ClickTab1() Handles ShortcutFehrestMataleb1.ClickTab1
         JostojogarMataleb1.NamFileXML = ShortcutFehrestMataleb1.Tab1.Tag
+        NamZirTabagheh = btnOnvanMataleb1.Image.Tag
         JostojogarMataleb1.AmadehSazi()
     End Sub
 
     Private Sub ShortcutFehrestMataleb1_ClickTab2() Handles ShortcutFehrestMataleb1.ClickTab2
         JostojogarMataleb1.NamFileXML = ShortcutFehrestMataleb1.Tab2.Tag
+        NamZirTabagheh = btnOnvanMataleb2.Image.Tag
         JostojogarMataleb1.AmadehSazi()
     End Sub
 
     Private Sub ShortcutFehrestMataleb1_ClickTab3() Handles ShortcutFehrestMataleb1.ClickTab3
         JostojogarMataleb1.NamFileXML = ShortcutFehrestMataleb1.Tab3.Tag
+        NamZirTabagheh = btnOnvanMataleb3.Image.Tag
         JostojogarMataleb1.AmadehSazi()
     End Sub
 
     Private Sub ShortcutFehrestMataleb1_ClickTab4() Handles ShortcutFehrestMataleb1.ClickTab4
         JostojogarMataleb1.NamFileXML = ShortcutFehrestMataleb1.Tab4.Tag
+        NamZirTabagheh = btnOnvanMataleb4.Image.Tag
         JostojogarMataleb1.AmadehSazi()
     End Sub
 

@@ -125,6 +125,7 @@ Public Class Job09and11to13Tests
             DoBarKlik(Jostojo.cboJostejoo)
             Assert.True(Maghaleh.Visible)
             Assert.Equal("شیر مادر", Maghaleh.lblOnvanMaghaleh.Text)
+            Assert.Equal("پزشکی - راهنمای بارداری و بچه داری", Maghaleh.lblOnvan.Text)
         Finally
             f.btnSafhehyNokhost.PerformClick()
         End Try
