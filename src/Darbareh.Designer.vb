@@ -65,7 +65,7 @@ Partial Class Darbareh
         Me.llblSite.AutoSize = True
         Me.llblSite.BackColor = System.Drawing.Color.Transparent
         Me.llblSite.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.llblSite.Location = New System.Drawing.Point(137, 240)
+        Me.llblSite.Location = New System.Drawing.Point(3, 256)
         Me.llblSite.Name = "llblSite"
         Me.llblSite.Size = New System.Drawing.Size(102, 13)
         Me.llblSite.TabIndex = 11
