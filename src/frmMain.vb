@@ -41,6 +41,16 @@ Public Class frmMain
             MyBase.WndProc(m)
         End If
     End Sub
+    Dim NoghtehKeshidan As Point
+    ''' <summary>
+    ''' Where no WM_NCHITTEST arrives for the surface (Mono), its MouseDown and MouseMove drag the form.
+    ''' </summary>
+    Private Sub frmMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+        NoghtehKeshidan = e.Location
+    End Sub
+    Private Sub frmMain_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+        If e.Button = MouseButtons.Left Then Location += New Size(e.X - NoghtehKeshidan.X, e.Y - NoghtehKeshidan.Y)
+    End Sub
     ''' <summary>
     ''' Shows or hides the window with AnimateWindow. Start = False always adds AW_HIDE, so the
     ''' window disappears when the animation ends. An unknown effect name does nothing.

@@ -142,6 +142,8 @@ Public Class Job10and14to16Tests
     Public Sub ContentsButtonEnlargesWindowAndHomeRestoresIt()
         Dim f As frmMain = FormAsly()
         Dim Paein() As Integer = {f.btnSafhehyNokhost.Top, f.btnFehrestMataleb.Top, f.btnKhoroj.Top, f.panelSalamat.Top}
+        ' The home layout keeps its designed places (fonts of the designed size, no scaling).
+        Assert.Equal({411, 331}, {f.btnKhoroj.Top, f.panelSalamat.Top})
         Try
             f.btnFehrestMataleb.PerformClick()
             Assert.Equal(SizePanjreh.SizePanjrehLarge, AndazehFelyBarnameh)
@@ -158,6 +160,23 @@ Public Class Job10and14to16Tests
         Assert.Equal(New Size(516, 463), f.Size)
         Assert.True(f.SafhehyNokhost1.Visible)
         Assert.Equal(Paein, {f.btnSafhehyNokhost.Top, f.btnFehrestMataleb.Top, f.btnKhoroj.Top, f.panelSalamat.Top})
+    End Sub
+
+    <Fact>
+    Public Sub DragOfTheSurfaceMovesTheWindow()
+        Dim f As frmMain = FormAsly()
+        Dim Ghably As Point = f.Location
+        Dim Bf = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Try
+            GetType(Control).GetMethod("OnMouseDown", Bf).Invoke(f, {New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)})
+            GetType(Control).GetMethod("OnMouseMove", Bf).Invoke(f, {New MouseEventArgs(MouseButtons.Left, 0, 40, 30, 0)})
+            Assert.Equal(Ghably + New Size(30, 20), f.Location)
+            ' Without the left button a move is only a hover.
+            GetType(Control).GetMethod("OnMouseMove", Bf).Invoke(f, {New MouseEventArgs(MouseButtons.None, 0, 70, 50, 0)})
+            Assert.Equal(Ghably + New Size(30, 20), f.Location)
+        Finally
+            f.Location = Ghably
+        End Try
     End Sub
 End Class
 
