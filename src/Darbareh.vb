@@ -27,20 +27,10 @@ Public Class Darbareh
     End Sub
 
     Private Sub llblSite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblSite.LinkClicked
-        Try
-            System.Diagnostics.Process.Start("http://www.vendor-site.example/")
-        Catch ex As System.ComponentModel.Win32Exception
-            ' Mono hands no URL to a browser by itself; xdg-open does.
-            System.Diagnostics.Process.Start("xdg-open", """http://www.vendor-site.example/""")
-        End Try
+        BazKardanNeshani("http://www.vendor-site.example/")
     End Sub
 
     Private Sub llblMail_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblMail.LinkClicked
-        Try
-            System.Diagnostics.Process.Start("mailto:support@vendor-site.example?subject=SalnamehSalamat 4.0")
-        Catch ex As System.ComponentModel.Win32Exception
-            ' Mono hands no URL to a browser by itself; xdg-open does.
-            System.Diagnostics.Process.Start("xdg-open", """mailto:support@vendor-site.example?subject=SalnamehSalamat 4.0""")
-        End Try
+        BazKardanNeshani("mailto:support@vendor-site.example?subject=SalnamehSalamat 4.0")
     End Sub
 End Class

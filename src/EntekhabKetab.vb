@@ -186,12 +186,7 @@ Public Class EntekhabKetab
         ' Only absolute http or https links are opened. Anything else is ignored.
         If Not Uri.TryCreate(llblManba.Text.Trim(), UriKind.Absolute, ManbaUri) Then Exit Sub
         If ManbaUri.Scheme <> Uri.UriSchemeHttp AndAlso ManbaUri.Scheme <> Uri.UriSchemeHttps Then Exit Sub
-        Try
-            System.Diagnostics.Process.Start(ManbaUri.AbsoluteUri)
-        Catch ex As System.ComponentModel.Win32Exception
-            ' Mono hands no URL to a browser by itself; xdg-open does.
-            System.Diagnostics.Process.Start("xdg-open", """" & ManbaUri.AbsoluteUri & """")
-        End Try
+        BazKardanNeshani(ManbaUri.AbsoluteUri)
     End Sub
 
     ''' <summary>

@@ -52,6 +52,18 @@ Module MotghayrhayEshteraky
         Return Int((Max - Min + 1) * Rnd() + Min)
     End Function
 
+    ''' <summary>
+    ''' Opens a link in the user's browser or mail program.
+    ''' </summary>
+    Public Sub BazKardanNeshani(ByVal Neshani As String)
+        Try
+            System.Diagnostics.Process.Start(Neshani)
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono hands no URL to a browser by itself; xdg-open does.
+            System.Diagnostics.Process.Start("xdg-open", """" & Neshani & """")
+        End Try
+    End Sub
+
 
     Public Enum NoveEffect
         AzRastBeChap = 1
