@@ -433,7 +433,7 @@ Partial Class MohasebehShakhesha
         Me.btnVaznCharbyBadan2.ForeColor = System.Drawing.Color.Black
         Me.btnVaznCharbyBadan2.Location = New System.Drawing.Point(104, 122)
         Me.btnVaznCharbyBadan2.Name = "btnVaznCharbyBadan2"
-        Me.btnVaznCharbyBadan2.Size = New System.Drawing.Size(171, 23)
+        Me.btnVaznCharbyBadan2.Size = New System.Drawing.Size(171, 21)
         Me.btnVaznCharbyBadan2.TabIndex = 16
         Me.btnVaznCharbyBadan2.Text = "وزن  و درصد چربی بدن"
         Me.btnVaznCharbyBadan2.UseVisualStyleBackColor = True
@@ -503,7 +503,7 @@ Partial Class MohasebehShakhesha
         Me.btnVaznCharbyBadan1.ForeColor = System.Drawing.Color.Black
         Me.btnVaznCharbyBadan1.Location = New System.Drawing.Point(104, 68)
         Me.btnVaznCharbyBadan1.Name = "btnVaznCharbyBadan1"
-        Me.btnVaznCharbyBadan1.Size = New System.Drawing.Size(171, 23)
+        Me.btnVaznCharbyBadan1.Size = New System.Drawing.Size(171, 21)
         Me.btnVaznCharbyBadan1.TabIndex = 11
         Me.btnVaznCharbyBadan1.Text = "وزن و درصد چربی بدن"
         Me.btnVaznCharbyBadan1.UseVisualStyleBackColor = True
@@ -777,7 +777,7 @@ Partial Class MohasebehShakhesha
         Me.btnMohasebehMasrafKalory.ForeColor = System.Drawing.Color.Black
         Me.btnMohasebehMasrafKalory.Location = New System.Drawing.Point(104, 122)
         Me.btnMohasebehMasrafKalory.Name = "btnMohasebehMasrafKalory"
-        Me.btnMohasebehMasrafKalory.Size = New System.Drawing.Size(171, 23)
+        Me.btnMohasebehMasrafKalory.Size = New System.Drawing.Size(171, 21)
         Me.btnMohasebehMasrafKalory.TabIndex = 16
         Me.btnMohasebehMasrafKalory.Text = "محاسبه ی مصرف کالری"
         Me.btnMohasebehMasrafKalory.UseVisualStyleBackColor = True
@@ -853,7 +853,7 @@ Partial Class MohasebehShakhesha
         Me.btnMohasebehTodeyeAzolehSathBadan.ForeColor = System.Drawing.Color.Black
         Me.btnMohasebehTodeyeAzolehSathBadan.Location = New System.Drawing.Point(6, 188)
         Me.btnMohasebehTodeyeAzolehSathBadan.Name = "btnMohasebehTodeyeAzolehSathBadan"
-        Me.btnMohasebehTodeyeAzolehSathBadan.Size = New System.Drawing.Size(87, 23)
+        Me.btnMohasebehTodeyeAzolehSathBadan.Size = New System.Drawing.Size(87, 21)
         Me.btnMohasebehTodeyeAzolehSathBadan.TabIndex = 27
         Me.btnMohasebehTodeyeAzolehSathBadan.Text = "محاسبه"
         Me.btnMohasebehTodeyeAzolehSathBadan.UseVisualStyleBackColor = True
@@ -895,7 +895,7 @@ Partial Class MohasebehShakhesha
         Me.btnMohasebehTodeyeAzoleh2.ForeColor = System.Drawing.Color.Black
         Me.btnMohasebehTodeyeAzoleh2.Location = New System.Drawing.Point(6, 95)
         Me.btnMohasebehTodeyeAzoleh2.Name = "btnMohasebehTodeyeAzoleh2"
-        Me.btnMohasebehTodeyeAzoleh2.Size = New System.Drawing.Size(87, 23)
+        Me.btnMohasebehTodeyeAzoleh2.Size = New System.Drawing.Size(87, 21)
         Me.btnMohasebehTodeyeAzoleh2.TabIndex = 16
         Me.btnMohasebehTodeyeAzoleh2.Text = "محاسبه"
         Me.btnMohasebehTodeyeAzoleh2.UseVisualStyleBackColor = True
@@ -925,7 +925,7 @@ Partial Class MohasebehShakhesha
         Me.btnMohasebehTodeyeAzoleh1.ForeColor = System.Drawing.Color.Black
         Me.btnMohasebehTodeyeAzoleh1.Location = New System.Drawing.Point(6, 38)
         Me.btnMohasebehTodeyeAzoleh1.Name = "btnMohasebehTodeyeAzoleh1"
-        Me.btnMohasebehTodeyeAzoleh1.Size = New System.Drawing.Size(87, 23)
+        Me.btnMohasebehTodeyeAzoleh1.Size = New System.Drawing.Size(87, 21)
         Me.btnMohasebehTodeyeAzoleh1.TabIndex = 11
         Me.btnMohasebehTodeyeAzoleh1.Text = "محاسبه"
         Me.btnMohasebehTodeyeAzoleh1.UseVisualStyleBackColor = True
@@ -981,7 +981,7 @@ Partial Class MohasebehShakhesha
         Me.btnMohasebehTaeinJoseh.ForeColor = System.Drawing.Color.Black
         Me.btnMohasebehTaeinJoseh.Location = New System.Drawing.Point(121, 135)
         Me.btnMohasebehTaeinJoseh.Name = "btnMohasebehTaeinJoseh"
-        Me.btnMohasebehTaeinJoseh.Size = New System.Drawing.Size(124, 23)
+        Me.btnMohasebehTaeinJoseh.Size = New System.Drawing.Size(124, 21)
         Me.btnMohasebehTaeinJoseh.TabIndex = 16
         Me.btnMohasebehTaeinJoseh.Text = "تعیین جثه"
         Me.btnMohasebehTaeinJoseh.UseVisualStyleBackColor = True

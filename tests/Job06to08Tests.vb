@@ -13,6 +13,7 @@ Public Class Job06to08Tests
             Esm.cboJostejoo.SelectedIndex = 1
             Assert.False(Esm.picPishfarzAsamy.Visible)
             Assert.Equal("مینا", Esm.lblNam.Text)
+            Assert.True(TextRenderer.MeasureText(Esm.lblNam.Text, Esm.lblNam.Font).Height <= Esm.lblNam.Height)
             Assert.Equal("آبگینه، شیشه رنگین", Esm.lblManyEsm.Text)
             Assert.Equal("فارسی", Esm.lblRisheh.Text)
         Finally
