@@ -43,9 +43,8 @@ Public Class Alaghemandyha
     Dim tmpItem As String = Nothing
     For Eidx As Integer = 0 To cboJostejoo.AutoCompleteCustomSource.Count - 1
       tmpItem = cboJostejoo.AutoCompleteCustomSource.Item(Eidx).ToString
-      ' InStr ignores case, and the first stored entry whose whole text contains the box text is
-      ' the one removed.
-      If InStr(1, tmpItem, cboJostejoo.Text, CompareMethod.Text) <> 0 Then
+      ' The first stored entry whose title (field 2) is the box text is the one removed.
+      If Split(tmpItem, "|")(2) = cboJostejoo.Text Then
         Dim Res As Integer = MessageBox.Show("آیا می خواهید مقاله " & vbCr & cboJostejoo.Text & vbCr & "را از فهرست علاقه مندی ها پاک کنید ؟", "پاک کردن", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
         If Res = DialogResult.No Then
           Exit Sub
@@ -87,7 +86,7 @@ Public Class Alaghemandyha
       Dim tmpValue() As String = Nothing
       For Eidx As Integer = 0 To cboJostejoo.AutoCompleteCustomSource.Count - 1
         tmpItem = cboJostejoo.AutoCompleteCustomSource.Item(Eidx).ToString
-        If InStr(1, tmpItem, cboJostejoo.Text, CompareMethod.Text) <> 0 Then
+        If Split(tmpItem, "|")(2) = cboJostejoo.Text Then
           tmpValue = Split(tmpItem, "|")
           'tmpValue(0) namfile, tmpValue(1) shomareh maghaleh
           RaiseEvent MaghalehEntekhabShod(tmpValue(0), tmpValue(1), cboJostejoo.Text, tmpValue(3))
@@ -111,7 +110,7 @@ Public Class Alaghemandyha
         Dim tmpValue() As String = Nothing
         For Eidx As Integer = 0 To cboJostejoo.AutoCompleteCustomSource.Count - 1
           tmpItem = cboJostejoo.AutoCompleteCustomSource.Item(Eidx).ToString
-          If InStr(1, tmpItem, cboJostejoo.Text, CompareMethod.Text) <> 0 Then
+          If Split(tmpItem, "|")(2) = cboJostejoo.Text Then
             tmpValue = Split(tmpItem, "|")
             'tmpValue(0) namfile, tmpValue(1) shomareh maghaleh
             RaiseEvent MaghalehEntekhabShod(tmpValue(0), tmpValue(1), cboJostejoo.Text, tmpValue(3))

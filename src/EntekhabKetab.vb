@@ -21,9 +21,8 @@ Public Class EntekhabKetab
     End Sub
 
     Private Sub GerftanDastanak()
-        ' Searches every subfolder of the library folder, so stories in nested folders are listed
-        ' too.
-        searchResults = My.Computer.FileSystem.GetFiles(MahlNasbBarnameh & "\KetabKhaneh", FileIO.SearchOption.SearchAllSubDirectories, "*.xml")
+        ' Lists the files directly in the library folder, the one place a story is read from.
+        searchResults = My.Computer.FileSystem.GetFiles(MahlNasbBarnameh & "\KetabKhaneh", FileIO.SearchOption.SearchTopLevelOnly, "*.xml")
         ' If no files are found, the list and search index are left as they were.
         If searchResults Is Nothing Or searchResults.Count < 1 Then
             MessageBox.Show("هیچ داستان کوتاهی وجود ندارد", "توجه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
@@ -101,6 +100,8 @@ Public Class EntekhabKetab
 
     Private Sub lstKetab_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles lstKetab.DrawItem
         e.DrawBackground()
+        ' An empty list is painted with index -1, which has no item to draw.
+        If e.Index = -1 Then Exit Sub
         Dim x As New StringFormat
         x.LineAlignment = StringAlignment.Center
         x.Alignment = StringAlignment.Far
@@ -126,9 +127,8 @@ Public Class EntekhabKetab
             Dim DastanakST As String = Nothing
             For i = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
                 DastanakST = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
-                ' This is a case-insensitive substring match over the whole entry, so the first
-                ' entry whose latin name, title or tag contains the selected title wins.
-                If InStr(1, DastanakST, lstKetab.Text, vbTextCompare) Then
+                ' The first entry whose title (field 1) is the selected title wins.
+                If Split(DastanakST, "|")(1) = lstKetab.Text Then
                     Lecelotor = Split(DastanakST, "|")
                     RaiseEvent DastanakEntekhabShod(Lecelotor(0), txtJostejoo.AutoCompleteCustomSource)
                     Exit Sub
@@ -146,7 +146,7 @@ Public Class EntekhabKetab
 
         For i = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
             DastanakST = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
-            If InStr(1, DastanakST, lstKetab.Text, vbTextCompare) Then
+            If Split(DastanakST, "|")(1) = lstKetab.Text Then
                 Lecelotor = Split(DastanakST, "|")
                 RaiseEvent DastanakEntekhabShod(Lecelotor(0), txtJostejoo.AutoCompleteCustomSource)
                 Exit Sub
@@ -163,9 +163,9 @@ Public Class EntekhabKetab
 
         For i = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
             DastanakST = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
-            ' This uses the same first-substring match as opening, so the details shown belong to
-            ' the entry that Enter or double-click would open.
-            If InStr(1, DastanakST, lstKetab.Text, vbTextCompare) Then
+            ' This uses the same title match as opening, so the details shown belong to the entry
+            ' that Enter or double-click would open.
+            If Split(DastanakST, "|")(1) = lstKetab.Text Then
                 Lecelotor = Split(DastanakST, "|")
                 Exit For
             End If

@@ -180,10 +180,4 @@ Public Class Job09and11to13Tests
             f.btnSafhehyNokhost.PerformClick()
         End Try
     End Sub
-
-    Private Shared Sub DoBarKlik(ByVal ctl As Control)
-        Dim OnMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        OnMouseDown.Invoke(ctl, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-        OnMouseDown.Invoke(ctl, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
-    End Sub
 End Class

@@ -68,6 +68,24 @@ Public Class KetabVaMatalebRulesTests
             Klik(Alaghe.cboJostejoo)
             Alaghe.cboJostejoo.Text = ""
             Assert.Equal(3, Alaghe.cboJostejoo.Items.Count)
+            ' A title inside an earlier entry opens, by Enter or double-click, and deletes its own entry.
+            Dim Khab As String = "medicalssl|2|خواب کافی|پزشکی - دانستنی های پزشکی"
+            Tanzimat.AlaghehMandyha = New StringCollection
+            Tanzimat.AlaghehMandyha.AddRange({Khab, "medicalssl|4|خواب|پزشکی - دانستنی های پزشکی"})
+            Ersal.Clear()
+            Klik(Fehrest.picAlaghehMandyha)
+            Alaghe.cboJostejoo.SelectedIndex = 1
+            Kelid(Alaghe.cboJostejoo, ChrW(13))
+            Assert.Equal({"medicalssl|4|خواب|پزشکی - دانستنی های پزشکی"}, Ersal)
+            Ersal.Clear()
+            Klik(Fehrest.picAlaghehMandyha)
+            Alaghe.cboJostejoo.SelectedIndex = 1
+            DoBarKlik(Alaghe.cboJostejoo)
+            Assert.Equal({"medicalssl|4|خواب|پزشکی - دانستنی های پزشکی"}, Ersal.Distinct())
+            Klik(Fehrest.picAlaghehMandyha)
+            Alaghe.cboJostejoo.SelectedIndex = 1
+            JavabPayam(DialogResult.Yes, Sub() Klik(Alaghe.picPakKardan))
+            Assert.Equal({Khab}, Tanzimat.AlaghehMandyha.Cast(Of String).ToArray())
             ' No favourites: the page is shown empty and disabled.
             Tanzimat.AlaghehMandyha = New StringCollection
             Klik(Fehrest.picAlaghehMandyha)
@@ -118,6 +136,47 @@ Public Class KetabVaMatalebRulesTests
             Tanzimat.Ketab1Setareh = Ghafaseh(0) : Tanzimat.Ketab2Setareh = Ghafaseh(1) : Tanzimat.Ketab3Setareh = Ghafaseh(2)
             Tanzimat.Save()
             f.btnSafhehyNokhost.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StoryTitleInsideAnotherEntryShowsAndOpensItselfAndOnlyTopLevelFilesAreListed()
+        Dim f As frmMain = FormAsly()
+        Dim Entekhab As EntekhabKetab = f.Saheye31.EntekhabKetab1
+        Dim Namyesh As NamyeshKetab = f.Saheye31.NamyeshKetab1
+        Dim Bf = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim Asl As String = MahlNasbBarnameh
+        Dim Nasb As String = PooshehMovaghat()
+        ' Each title is the other's tag, so whichever entry comes first holds both titles.
+        For Each Dastan In {({"", "Gol", "گل", "سرو"}), ({"", "Sarv", "سرو", "گل"}), ({"/Zir", "Bid", "بید", "درخت"})}
+            IO.Directory.CreateDirectory(Nasb & "/KetabKhaneh" & Dastan(0))
+            IO.File.WriteAllText(Nasb & "/KetabKhaneh" & Dastan(0) & "/" & Dastan(1) & ".xml", "<" & Dastan(1) & "><NamFarsi>" & Dastan(2) & "</NamFarsi><BarChasb>" & Dastan(3) & "</BarChasb><Matn>" & Dastan(1) & "</Matn></" & Dastan(1) & ">")
+        Next
+        Try
+            f.SafhehyNokhost1.Btn3.PerformClick()
+            MahlNasbBarnameh = Nasb
+            f.Saheye31.Tab1.Tab2.PerformClick()
+            Assert.Equal({"سرو", "گل"}, Entekhab.lstKetab.Items.Cast(Of String).OrderBy(Function(s) s).ToArray())
+            For Each Onvan As String In {"گل", "سرو"}
+                Entekhab.lstKetab.SelectedIndex = Entekhab.lstKetab.Items.IndexOf(Onvan)
+                Assert.Equal(Onvan, Entekhab.lblNamKetab.Text)
+                Assert.NotEqual(Onvan, Entekhab.lblBarchasb.Text)
+                Kelid(Entekhab.lstKetab, ChrW(13))
+                Assert.Equal(Onvan, Namyesh.lblNamDastanak.Text)
+                Klik(Namyesh.picBargashtBeSafheyGhabl)
+                GetType(Control).GetMethod("OnMouseDoubleClick", Bf).Invoke(Entekhab.lstKetab, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                Assert.Equal(Onvan, Namyesh.lblNamDastanak.Text)
+                Klik(Namyesh.picBargashtBeSafheyGhabl)
+            Next
+            ' A search with no match leaves an empty list, which is still painted, with index -1.
+            Entekhab.txtJostejoo.Text = "ناموجود"
+            Using g As Graphics = Entekhab.lstKetab.CreateGraphics()
+                GetType(ListBox).GetMethod("OnDrawItem", Bf).Invoke(Entekhab.lstKetab, {New DrawItemEventArgs(g, Entekhab.lstKetab.Font, Rectangle.Empty, -1, DrawItemState.None)})
+            End Using
+        Finally
+            MahlNasbBarnameh = Asl
+            f.btnSafhehyNokhost.PerformClick()
+            IO.Directory.Delete(Nasb, True)
         End Try
     End Sub
 

@@ -35,6 +35,13 @@ Module Komaki
         End If
     End Sub
 
+    ''' <summary>Two quick presses, which the favourites and search boxes take as a double-click.</summary>
+    Sub DoBarKlik(ByVal ctl As Control)
+        Dim OnMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        OnMouseDown.Invoke(ctl, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        OnMouseDown.Invoke(ctl, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+    End Sub
+
     ''' <summary>Typing: a key press, then the box's text changes.</summary>
     Sub Taip(ByVal cbo As ComboBox, ByVal Matn As String)
         Kelid(cbo, Matn(0))
