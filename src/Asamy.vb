@@ -19,6 +19,7 @@ Public Class Asamy
         Me.cboAlefba.SelectedIndex = -1
         Me.cboJostejoo.Items.Clear()
         Me.cboJostejoo.Text = Nothing
+        Me.cboJostejoo.AutoCompleteCustomSource.Clear()
     End Sub
 
     Private Sub cboAlefba_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAlefba.SelectedIndexChanged

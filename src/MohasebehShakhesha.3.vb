@@ -59,9 +59,8 @@ Partial Public Class MohasebehShakhesha
 
     Private Sub btnMohasebehAval_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehAval.Click
 
-        ' Comparing a String to Nothing in VB treats Nothing as an empty string, so an empty box
-        ' also stops the calculation.
-        If cboJensiatAval.SelectedIndex = -1 Or txtGhadAval.Text = Nothing Then Exit Sub
+        ' An empty box, or one still showing its hint, is not a number and stops the calculation.
+        If cboJensiatAval.SelectedIndex = -1 Or Not IsNumeric(txtGhadAval.Text) Then Exit Sub
 
         ' Heights of 100 cm or less are cleared and ignored. The formulas below subtract up to
         ' 152.4 from the height. CInt rounds, so 100.4 is rejected.
@@ -115,7 +114,7 @@ Partial Public Class MohasebehShakhesha
 
     Private Sub btnMohasebehDovom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehDovom.Click
 
-        If cboJensiatDovom.SelectedIndex = -1 Or txtGhadDovom.Text = Nothing Then Exit Sub
+        If cboJensiatDovom.SelectedIndex = -1 Or Not IsNumeric(txtGhadDovom.Text) Then Exit Sub
 
         If CInt(txtGhadDovom.Text) <= 100 Then
 
@@ -162,7 +161,7 @@ Partial Public Class MohasebehShakhesha
 
     Private Sub btnMohasebehBroka_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMohasebehBroka.Click
 
-        If cboJensiatBroka.SelectedIndex = -1 Or txtGhadBroka.Text = Nothing Then Exit Sub
+        If cboJensiatBroka.SelectedIndex = -1 Or Not IsNumeric(txtGhadBroka.Text) Then Exit Sub
 
         If CInt(txtGhadBroka.Text) <= 100 Then
 
@@ -207,8 +206,8 @@ Partial Public Class MohasebehShakhesha
 
     Private Sub btnMohasebehTodeyBadan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehTodeyBadan.Click
 
-        ' Either box being empty stops the calculation.
-        If txtGhadBMI.Text = Nothing Or txtVaznBMI.Text = Nothing Then Exit Sub
+        ' Either box being empty or still showing its hint stops the calculation.
+        If Not IsNumeric(txtGhadBMI.Text) Or Not IsNumeric(txtVaznBMI.Text) Then Exit Sub
 
         If CInt(txtGhadBMI.Text) <= 100 Then
 
@@ -455,7 +454,7 @@ Partial Public Class MohasebehShakhesha
     Private Sub btnVaznCharbyBadan1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVaznCharbyBadan1.Click
 
         ' Both boxes and a gender choice are required before calculating.
-        If txtVazn1CharbyBadan.Text = Nothing Or txtDorKamarCharbyBadan.Text = Nothing Or cboJensiat1CharbyBadan.SelectedIndex = -1 Then Exit Sub
+        If Not IsNumeric(txtVazn1CharbyBadan.Text) Or Not IsNumeric(txtDorKamarCharbyBadan.Text) Or cboJensiat1CharbyBadan.SelectedIndex = -1 Then Exit Sub
 
         Select Case cboJensiat1CharbyBadan.SelectedIndex
 
@@ -474,7 +473,7 @@ Partial Public Class MohasebehShakhesha
     Private Sub btnVaznCharbyBadan2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVaznCharbyBadan2.Click
 
         ' All three boxes and a gender choice are required before calculating.
-        If txtVazn2CharbyBadan.Text = Nothing Or txtGhadCharbyBadan.Text = Nothing Or txtSen.Text = Nothing Or cboJensiat2CharbyBadan.SelectedIndex = -1 Then Exit Sub
+        If Not IsNumeric(txtVazn2CharbyBadan.Text) Or Not IsNumeric(txtGhadCharbyBadan.Text) Or Not IsNumeric(txtSen.Text) Or cboJensiat2CharbyBadan.SelectedIndex = -1 Then Exit Sub
 
         Select Case cboJensiat2CharbyBadan.SelectedIndex
 
@@ -553,7 +552,7 @@ Partial Public Class MohasebehShakhesha
     Private Sub btnMohasebehMasrafKalory_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMohasebehMasrafKalory.Click
 
         ' All three boxes and a gender choice are required before calculating.
-        If txtVAznMasrafKalory.Text = Nothing Or txtGhadMasrafKalory.Text = Nothing Or txtSenMasrafKaolry.Text = Nothing Or cboJensiatMasrafKalory.SelectedIndex = -1 Then Exit Sub
+        If Not IsNumeric(txtVAznMasrafKalory.Text) Or Not IsNumeric(txtGhadMasrafKalory.Text) Or Not IsNumeric(txtSenMasrafKaolry.Text) Or cboJensiatMasrafKalory.SelectedIndex = -1 Then Exit Sub
 
         Select Case cboJensiatMasrafKalory.SelectedIndex
 

@@ -43,9 +43,8 @@ Partial Public Class MohasebehShakhesha
     End Sub
 
     Private Sub btnMohasebehTodeyeAzoleh1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehTodeyeAzoleh1.Click
-        ' In VB an empty Text equals Nothing, so this stops on blank fields or when no sex is
-        ' chosen.
-        If txtVazn1TodeyeAzoleh.Text = Nothing Or txtDorKamarTodeyeAzoleh.Text = Nothing Or cboJensiat1TodeyeAzoleh.SelectedIndex = -1 Then Return
+        ' Stops on fields that are blank or still show their hint, or when no sex is chosen.
+        If Not IsNumeric(txtVazn1TodeyeAzoleh.Text) Or Not IsNumeric(txtDorKamarTodeyeAzoleh.Text) Or cboJensiat1TodeyeAzoleh.SelectedIndex = -1 Then Return
 
         Dim OmumiVazn As Single = txtVazn1TodeyeAzoleh.Text
         Dim OmumiDorKamar As Single = txtDorKamarTodeyeAzoleh.Text
@@ -84,7 +83,7 @@ Partial Public Class MohasebehShakhesha
     End Sub
 
     Private Sub btnMohasebehTodeyeAzoleh2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehTodeyeAzoleh2.Click
-        If txtVazn2TodeyeAzoleh.Text = Nothing Or txtGhad1TodeyeAzoleh.Text = Nothing Or cboJensiat2TodeyeAzoleh.SelectedIndex = -1 Then Return
+        If Not IsNumeric(txtVazn2TodeyeAzoleh.Text) Or Not IsNumeric(txtGhad1TodeyeAzoleh.Text) Or cboJensiat2TodeyeAzoleh.SelectedIndex = -1 Then Return
 
         Dim OmumiVazn As Single = txtVazn2TodeyeAzoleh.Text
         ' Height and weight are squared separately so the ratio below is (weight / height)
@@ -114,7 +113,7 @@ Partial Public Class MohasebehShakhesha
     End Sub
 
     Private Sub btnMohasebehTodeyeAzolehSathBadan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehTodeyeAzolehSathBadan.Click
-        If txtVazn3TodeyeAzolehSathBadan.Text = Nothing Or txtGhad3TodeyeAzolehSathBadan.Text = Nothing Then Return
+        If Not IsNumeric(txtVazn3TodeyeAzolehSathBadan.Text) Or Not IsNumeric(txtGhad3TodeyeAzolehSathBadan.Text) Then Return
 
         Dim OmumiVazn As Single = txtVazn3TodeyeAzolehSathBadan.Text
         Dim OmumiGhad As Single = txtGhad3TodeyeAzolehSathBadan.Text
@@ -154,7 +153,7 @@ Partial Public Class MohasebehShakhesha
     End Sub
 
     Private Sub btnMohasebehTaeinJoseh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehTaeinJoseh.Click
-        If txtGhadTaeinJoseh.Text = Nothing Or txtMochDastTaeinJoseh.Text = Nothing Or cboJensiatTaeinJoseh.SelectedIndex = -1 Then Return
+        If Not IsNumeric(txtGhadTaeinJoseh.Text) Or Not IsNumeric(txtMochDastTaeinJoseh.Text) Or cboJensiatTaeinJoseh.SelectedIndex = -1 Then Return
 
         Dim OmumiMochDast As Single = txtMochDastTaeinJoseh.Text
         Dim OmumiGhad As Single = txtGhadTaeinJoseh.Text

@@ -145,21 +145,52 @@ Public Class MohasebatVaAzmoonRulesTests
     End Sub
 
     <Fact>
+    Public Sub CalculateWhileABoxStillShowsItsHintDoesNothing()
+        Dim f As frmMain = FormAsly()
+        Try
+            Dim m As MohasebehShakhesha = SafhehyMohasebat(f)
+            ' For each calculation, one of its boxes left showing its hint (the tooltip's text); the
+            ' others hold numbers and a gender is picked.
+            Dim Mavared = {({m.txtGhadAval, m.btnMohasebehAval, m.lblVaznKarbar}), ({m.txtGhadDovom, m.btnMohasebehDovom, m.lblVaznKarbar}),
+                           ({m.txtGhadBroka, m.btnMohasebehBroka, m.lblVaznKarbar}), ({m.txtVaznBMI, m.btnMohasebehTodeyBadan, m.lblBMI}),
+                           ({m.txtVazn1CharbyBadan, m.btnVaznCharbyBadan1, m.lblDarsadCharby}), ({m.txtSen, m.btnVaznCharbyBadan2, m.lblDarsadCharby}),
+                           ({m.txtGhadMasrafKalory, m.btnMohasebehMasrafKalory, m.lblMasrafKaloriRozaneh}), ({m.txtDorKamarTodeyeAzoleh, m.btnMohasebehTodeyeAzoleh1, m.lblJavabTodeyeAzoleh1}),
+                           ({m.txtVazn2TodeyeAzoleh, m.btnMohasebehTodeyeAzoleh2, m.lblJavabTodeyeAzoleh2}), ({m.txtVazn3TodeyeAzolehSathBadan, m.btnMohasebehTodeyeAzolehSathBadan, m.lblJavabTodeyeAzolehSathBadan}),
+                           ({m.txtMochDastTaeinJoseh, m.btnMohasebehTaeinJoseh, m.lblJavabTaeinJoseh})}
+            For Each c As Control In m.Controls.Cast(Of Control).SelectMany(Function(p) p.Controls.Cast(Of Control))
+                If TypeOf c Is TextBox Then c.Text = "170"
+                If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedIndex = 0
+            Next
+            For Each Mored As Object() In Mavared
+                Dim Ghabl As String = Mored(2).Text
+                Mored(0).Text = m.ToolTip1.GetToolTip(Mored(0))
+                Klik(Mored(1))
+                Assert.Equal(Ghabl, Mored(2).Text)
+                Mored(0).Text = "170"
+            Next
+        Finally
+            f.btnSafhehyNokhost.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NamesLetterMappingFilterAndPickedNameFields()
         Dim f As frmMain = FormAsly()
         Try
             f.SafhehyNokhost1.Btn2.PerformClick()
             Dim Esm As Asamy = f.Safheye21.Asamy1
-            ' "آ" and "ا" read different nodes (a and aa); a letter with no names gives an empty list.
+            ' A letter with no names gives an empty list; "آ" and "ا" read different nodes (a and aa).
+            Esm.cboAlefba.SelectedIndex = Esm.cboAlefba.Items.IndexOf("شروع با س")
+            Assert.Equal(0, Esm.cboJostejoo.Items.Count)
             Esm.cboAlefba.SelectedIndex = Esm.cboAlefba.Items.IndexOf("شروع با آ")
             Assert.Equal({"آرش", "آرمان"}, Esm.cboJostejoo.Items.Cast(Of String)().ToArray())
             Esm.cboAlefba.SelectedIndex = Esm.cboAlefba.Items.IndexOf("شروع با ا")
             Assert.Equal({"امید", "ایمان"}, Esm.cboJostejoo.Items.Cast(Of String)().ToArray())
-            Esm.cboAlefba.SelectedIndex = Esm.cboAlefba.Items.IndexOf("شروع با س")
-            Assert.Equal(0, Esm.cboJostejoo.Items.Count)
 
-            ' Changing the gender empties the list until a letter is picked again.
+            ' Changing the gender empties the list until a letter is picked again, typing too.
             Esm.cboJensiat.SelectedIndex = 1
+            Assert.Equal(0, Esm.cboJostejoo.Items.Count)
+            GetType(ComboBox).GetMethod("OnTextUpdate", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Esm.cboJostejoo, {EventArgs.Empty})
             Assert.Equal(0, Esm.cboJostejoo.Items.Count)
             Esm.cboAlefba.SelectedIndex = Esm.cboAlefba.Items.IndexOf("شروع با س")
             Assert.Equal({"سارا", "سپیده"}, Esm.cboJostejoo.Items.Cast(Of String)().ToArray())
