@@ -117,11 +117,11 @@ Public Class BeRoozResan
         If My.Computer.FileSystem.FileExists(MahlZakhirehFile) = True Then
             Exit Sub
         Else
-            ' Download errors are swallowed here. RunWorkerCompleted runs either way and removes
-            ' the item.
+            ' A download error is thrown on, so RunWorkerCompleted gets it in e.Error.
             Try
                 My.Computer.Network.DownloadFile(AddressFile, MahlZakhirehFile)
             Catch ex As Exception
+                Throw
             End Try
         End If
     End Sub
@@ -137,7 +137,9 @@ Public Class BeRoozResan
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ProgressBar2.Value = ProgressBar2.Maximum
-        If ShomarehFileDownload <> -1 Then
+        ' A failed download keeps its item and, as a cancel does, stops the rest.
+        If e.Error IsNot Nothing Then Laghv = True
+        If ShomarehFileDownload <> -1 AndAlso e.Error Is Nothing Then
             ' Removing the finished item means the next tick starts the next checked item.
             lstUpdate.Items.RemoveAt(ShomarehFileDownload)
             lstUpdate.Groups(0).Header = "داستان کوتاه(" & lstUpdate.Groups(0).Items.Count & ")"
@@ -162,6 +164,7 @@ Public Class BeRoozResan
             btnLaghv.Enabled = False
             btnDaryaft.Enabled = True
         End If
+        If e.Error IsNot Nothing Then lblEtlaatFileDaryafty.Text = "از برقراری ارتباط خود اطمینان حاصل کنید . مجددا سعی نمایید ..."
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrDaryfat.Tick

@@ -64,9 +64,17 @@ Public Class BeRoozResanRulesTests
             Next
             b.btnDaryaft.PerformClick()
             Sabr(Function() b.btnDaryaft.Enabled, 30)
+            ' The failed one stays listed and stops the rest, and the page says so; unchecked, the
+            ' rest go on.
+            Assert.Equal({"K5", "A2"}, b.lstUpdate.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+            Assert.Equal("از برقراری ارتباط خود اطمینان حاصل کنید . مجددا سعی نمایید ...", b.lblEtlaatFileDaryafty.Text)
+            b.lstUpdate.Items(0).Checked = False
+            b.btnDaryaft.PerformClick()
+            Sabr(Function() b.btnDaryaft.Enabled, 30)
+            Assert.Equal({"K5"}, b.lstUpdate.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+            Assert.Equal("دریافت بروز رسانی های انتخاب شده به پایان رسید . ", b.lblEtlaatFileDaryafty.Text)
             ' Each is saved in its own folder and nowhere else; the failed one leaves no file behind
             ' that would later count as present.
-            Assert.Equal(0, b.lstUpdate.Items.Count)
             Assert.Equal({"Cheragh.xml", "CheraghKhamoosh.xml", "LivanAb.xml"}, Namha(Nasb & "/KetabKhaneh"))
             Assert.Equal({"Ghaza.xml", "Khab.xml"}, Namha(Nasb & "/Test"))
             Assert.Equal({"KetabKhaneh", "LastSSL.xml", "Test"}, Namha(Nasb))
