@@ -6,7 +6,8 @@ Public Class FalnamehHafez
     Dim PakhshSedaValue As Boolean = True
 
     ''' <summary>
-    ''' Stores the sound choice in PakhshSedaValue; PakhshSeda decides by PakhshESeda.
+    ''' Stores the sound choice in PakhshSedaValue; PakhshSeda plays only when it and PakhshESeda
+    ''' are both on.
     ''' </summary>
     Public Property SedaPakhshSahvad() As Boolean
         Get
@@ -26,7 +27,7 @@ Public Class FalnamehHafez
     End Sub
 
     Private Sub PakhshSeda()
-        If PakhshESeda = True Then
+        If PakhshSedaValue AndAlso PakhshESeda = True Then
             My.Computer.Audio.Play(MahlNasbBarnameh & "\Sounds\titr.wav", AudioPlayMode.Background)
         End If
     End Sub

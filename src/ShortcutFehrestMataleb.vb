@@ -213,12 +213,12 @@ Public Class ShortcutFehrestMataleb
     End Sub
 
     ''' <summary>
-    ''' Plays only when the shared MotghayrhayEshteraky.PakhshESeda flag is on. The file path is
-    ''' MahlNasbBarnameh plus "\Sounds\mouse.wav". Background mode returns at once, so the click
-    ''' event is not delayed by the sound.
+    ''' Plays only when SedaPakhshSahvad and the shared MotghayrhayEshteraky.PakhshESeda flag are
+    ''' both on. The file path is MahlNasbBarnameh plus "\Sounds\mouse.wav". Background mode
+    ''' returns at once, so the click event is not delayed by the sound.
     ''' </summary>
     Private Sub PakhshSeda()
-        If MotghayrhayEshteraky.PakhshESeda Then
+        If PakhshSedaValue AndAlso MotghayrhayEshteraky.PakhshESeda Then
             My.Computer.Audio.Play(MotghayrhayEshteraky.MahlNasbBarnameh & "\Sounds\mouse.wav", AudioPlayMode.Background)
         End If
     End Sub

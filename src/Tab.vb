@@ -132,10 +132,11 @@ Public Class Tab
     End Property
 
     ''' <summary>
-    ''' Plays in the background, so the click does not wait for the sound to finish.
+    ''' Plays in the background, so the click does not wait for the sound to finish. Both this
+    ''' control's SedaPakhshSahvad and the sound setting must be on.
     ''' </summary>
     Private Sub PakhshSeda()
-        If PakhshESeda = True Then My.Computer.Audio.Play(MahlNasbBarnameh & "\Sounds\mouse.wav", AudioPlayMode.Background)
+        If PakhshSedaValue AndAlso PakhshESeda = True Then My.Computer.Audio.Play(MahlNasbBarnameh & "\Sounds\mouse.wav", AudioPlayMode.Background)
     End Sub
 
     ''' <summary>

@@ -15,7 +15,7 @@ Public Class TabNero10
 
 
     Private Sub PakhshSeda()
-        If PakhshESeda = True Then
+        If PakhshSedaValue AndAlso PakhshESeda = True Then
             ' Background mode returns at once, so a click does not wait for the sound to finish.
             My.Computer.Audio.Play(MahlNasbBarnameh & "\Sounds\mouse.wav", AudioPlayMode.Background)
         End If
@@ -35,7 +35,8 @@ Public Class TabNero10
 #Region "Propeties"
 
     ''' <summary>
-    ''' Stores the sound choice in PakhshSedaValue; PakhshSeda decides by PakhshESeda.
+    ''' Stores the sound choice in PakhshSedaValue; PakhshSeda plays only when it and PakhshESeda
+    ''' are both on.
     ''' </summary>
     Public Property SedaPakhshSahvad() As Boolean
         Get
