@@ -46,7 +46,7 @@ Public Class EntekhabAzmoonRavanShenasy
         Next i
         ReadXML.openXml(MotghayrhayEshteraky.MahlNasbBarnameh & "\Test\" & NamKhoao & ".xml")
 
-        ' Only Type 1 fills the labels. Other types leave them showing "-".
+        ' Only Type 1 fills the labels. Other types set them back to "-".
         Dim NoaAzmoon As Byte = ReadXML.ReadNode("/" & NamKhoao & "/Info/Type")
         Select Case NoaAzmoon
             Case 1
@@ -57,6 +57,12 @@ Public Class EntekhabAzmoonRavanShenasy
                 lblTedadSoalatAzmoon.Text = "تعداد سوالات آزمون : " & ReadXML.ReadNode("/" & NamKhoao & "/Info/Tedad")
                 lblTedadGozinhayHarSoal.Text = "تعداد گزينه هاي هر سوال : " & TedadGozineh
                 lblManbaaAzmoon.Text = "" & ReadXML.ReadNode("/" & NamKhoao & "/Info/Comment")
+
+            Case Else
+
+                lblManbaaAzmoon.Text = "-"
+                lblTedadGozinhayHarSoal.Text = "تعداد گزینه های هر سوال : -"
+                lblTedadSoalatAzmoon.Text = "تعداد سوالات آزمون : -"
 
         End Select
 

@@ -32,8 +32,9 @@ Public Class Saheye3
         Me.GerftanAzmoonRavanshenasy1.Visible = False
         Me.EntekhabKetab1.AmadehSazi()
         ' DoEvents runs queued messages, including paints and user clicks, before the panel shows,
-        ' so a click here can re-enter these handlers.
+        ' so a click here can re-enter these handlers; if another tab was picked meanwhile, it stays.
         Application.DoEvents()
+        If Me.Tab1.BackgroundImage.Tag <> "Tab2" Then Exit Sub
         Me.EntekhabKetab1.Visible = True
         Me.EntekhabKetab1.BringToFront()
 
