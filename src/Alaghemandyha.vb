@@ -86,8 +86,8 @@ Public Class Alaghemandyha
       Dim tmpValue() As String = Nothing
       For Eidx As Integer = 0 To cboJostejoo.AutoCompleteCustomSource.Count - 1
         tmpItem = cboJostejoo.AutoCompleteCustomSource.Item(Eidx).ToString
-        If Split(tmpItem, "|")(2) = cboJostejoo.Text Then
-          tmpValue = Split(tmpItem, "|")
+        tmpValue = Split(tmpItem, "|")
+        If tmpValue(2) = cboJostejoo.Text Then
           'tmpValue(0) namfile, tmpValue(1) shomareh maghaleh
           RaiseEvent MaghalehEntekhabShod(tmpValue(0), tmpValue(1), cboJostejoo.Text, tmpValue(3))
           Exit Sub
@@ -110,8 +110,8 @@ Public Class Alaghemandyha
         Dim tmpValue() As String = Nothing
         For Eidx As Integer = 0 To cboJostejoo.AutoCompleteCustomSource.Count - 1
           tmpItem = cboJostejoo.AutoCompleteCustomSource.Item(Eidx).ToString
-          If Split(tmpItem, "|")(2) = cboJostejoo.Text Then
-            tmpValue = Split(tmpItem, "|")
+          tmpValue = Split(tmpItem, "|")
+          If tmpValue(2) = cboJostejoo.Text Then
             'tmpValue(0) namfile, tmpValue(1) shomareh maghaleh
             RaiseEvent MaghalehEntekhabShod(tmpValue(0), tmpValue(1), cboJostejoo.Text, tmpValue(3))
             Exit For

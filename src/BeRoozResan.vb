@@ -117,12 +117,8 @@ Public Class BeRoozResan
         If My.Computer.FileSystem.FileExists(MahlZakhirehFile) = True Then
             Exit Sub
         Else
-            ' A download error is thrown on, so RunWorkerCompleted gets it in e.Error.
-            Try
-                My.Computer.Network.DownloadFile(AddressFile, MahlZakhirehFile)
-            Catch ex As Exception
-                Throw
-            End Try
+            ' A download error reaches RunWorkerCompleted in e.Error.
+            My.Computer.Network.DownloadFile(AddressFile, MahlZakhirehFile)
         End If
     End Sub
 

@@ -128,8 +128,8 @@ Public Class EntekhabKetab
             For i = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
                 DastanakST = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
                 ' The first entry whose title (field 1) is the selected title wins.
-                If Split(DastanakST, "|")(1) = lstKetab.Text Then
-                    Lecelotor = Split(DastanakST, "|")
+                Lecelotor = Split(DastanakST, "|")
+                If Lecelotor(1) = lstKetab.Text Then
                     RaiseEvent DastanakEntekhabShod(Lecelotor(0), txtJostejoo.AutoCompleteCustomSource)
                     Exit Sub
                 End If
@@ -146,8 +146,8 @@ Public Class EntekhabKetab
 
         For i = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
             DastanakST = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
-            If Split(DastanakST, "|")(1) = lstKetab.Text Then
-                Lecelotor = Split(DastanakST, "|")
+            Lecelotor = Split(DastanakST, "|")
+            If Lecelotor(1) = lstKetab.Text Then
                 RaiseEvent DastanakEntekhabShod(Lecelotor(0), txtJostejoo.AutoCompleteCustomSource)
                 Exit Sub
             End If
