@@ -323,36 +323,36 @@ Partial Public Class MohasebehShakhesha
     ''' <summary>
     ''' Converts the inputs before use: weight from kilograms to pounds (divided by 0.454) and waist
     ''' from centimetres to inches (divided by 2.54). For example, 80 kg becomes about 176.2 and 90
-    ''' cm becomes about 35.4. The original kilogram value is kept in VanMasterai for the
+    ''' cm becomes about 35.4. The original kilogram value is kept in VaznKilogram for the
     ''' lean-weight figure.
     ''' </summary>
     Private Sub DarsadCharbyBadan1(ByVal DorKamar As Single, ByVal Vazn As Single, ByVal Mard As Boolean)
-        Const zan As Boolean = True
-        Const Mrd As Boolean = False
-        Dim FatTosatBadBadan As Single
-        Dim FatSaalByBadan As Single
-        Dim FatByBadan As Single
-        Dim VanMasterai As Single = Vazn
-        ' Vazn is reused in pounds from here on. VanMasterai still holds kilograms.
+        Const Mardan As Boolean = True
+        Const Zanan As Boolean = False
+        Dim MohasebehShode_kamar As Single
+        Dim MohasebehShode_vazn As Single
+        Dim MohasebehShode_darsadcharbi As Single
+        Dim VaznKilogram As Single = Vazn
+        ' Vazn is reused in pounds from here on. VaznKilogram still holds kilograms.
         Vazn = Vazn / 0.454
         DorKamar = DorKamar / 2.54
 
-        FatTosatBadBadan = (4.15 * DorKamar)
-        FatSaalByBadan = (1.082 * Vazn)
-        FatByBadan = 0
+        MohasebehShode_kamar = (4.15 * DorKamar)
+        MohasebehShode_vazn = (1.082 * Vazn)
+        MohasebehShode_darsadcharbi = 0
 
         Select Case Mard
 
-            ' zan is True, so this branch runs when Mard is True. The click handler passes True
+            ' Mardan is True, so this branch runs when Mard is True. The click handler passes True
             ' for combo index 0. This branch uses 98.42 and passes True on to the display routine.
-            Case zan
-                FatByBadan = (98.42 + Math.Abs(FatTosatBadBadan - FatSaalByBadan) - Vazn) / Vazn * 100
+            Case Mardan
+                MohasebehShode_darsadcharbi = (98.42 + Math.Abs(MohasebehShode_kamar - MohasebehShode_vazn) - Vazn) / Vazn * 100
                 ' Math.Abs means a negative result from the formula is shown as its positive size.
-                Call NamyeshNatijehDarsadCharbyBeKarbar(Math.Abs(CDec(FatByBadan)), True, CInt(VanMasterai))
+                Call NamyeshNatijehDarsadCharbyBeKarbar(Math.Abs(CDec(MohasebehShode_darsadcharbi)), True, CInt(VaznKilogram))
 
-            Case Mrd
-                FatByBadan = (76.76 + Math.Abs(FatTosatBadBadan - FatSaalByBadan) - Vazn) / Vazn * 100
-                Call NamyeshNatijehDarsadCharbyBeKarbar(Math.Abs(CDec(FatByBadan)), False, CInt(VanMasterai))
+            Case Zanan
+                MohasebehShode_darsadcharbi = (76.76 + Math.Abs(MohasebehShode_kamar - MohasebehShode_vazn) - Vazn) / Vazn * 100
+                Call NamyeshNatijehDarsadCharbyBeKarbar(Math.Abs(CDec(MohasebehShode_darsadcharbi)), False, CInt(VaznKilogram))
 
         End Select
 
@@ -371,8 +371,8 @@ Partial Public Class MohasebehShakhesha
     End Sub
 
     Private Sub DarsadCharbyBadan2(ByVal Sen As Single, ByVal Vazn As Single, ByVal Ghad As Single, ByVal Mard As Boolean)
-        Const zan As Boolean = True
-        Const Mardi As Boolean = False
+        Const Mardan As Boolean = True
+        Const Zanan As Boolean = False
         ' BMI here is kilograms over metres squared, from a height given in centimetres. For
         ' example, 70 kg and 175 cm give 70 / 3.0625 = about 22.86.
         Dim BMI As Single = Vazn / ((Ghad / 100) * (Ghad / 100))
@@ -380,14 +380,14 @@ Partial Public Class MohasebehShakhesha
 
         Select Case Mard
 
-            ' zan is True, so this branch runs when Mard is True (combo index 0). Only this branch
+            ' Mardan is True, so this branch runs when Mard is True (combo index 0). Only this branch
             ' subtracts the extra 10.8. For age 30 at BMI 22.86: 27.43 + 6.9 - 5.4 = 28.93, and
             ' 18.13 after the 10.8.
-            Case zan
+            Case Mardan
                 Darsad = (BMI * 1.2 + 0.23 * Sen) - 10.8 - 5.4
                 Call NamyeshNatijehDarsadCharbyBeKarbar(Math.Abs(CDec(Darsad)), True, CInt(Vazn))
 
-            Case Mardi
+            Case Zanan
                 Darsad = (BMI * 1.2 + 0.23 * Sen) - 0 - 5.4
                 Call NamyeshNatijehDarsadCharbyBeKarbar(Math.Abs(CDec(Darsad)), False, CInt(Vazn))
 
@@ -401,14 +401,14 @@ Partial Public Class MohasebehShakhesha
     ''' </summary>
     Private Sub NamyeshNatijehDarsadCharbyBeKarbar(ByVal Darsd As Single, ByVal Mard As Boolean, ByVal VaznBadan As Integer)
 
-        Const Zan As Boolean = True
+        Const Mardan As Boolean = True
 
         ' CInt rounds half to even, so 12.5 is shown as 12.
         lblDarsadCharby.Text = CInt(Darsd) & " عدد درصد چربی بدن شما می باشد."
 
         Select Case Mard
 
-            Case Zan
+            Case Mardan
                 If Darsd <= 11 Then
                     lblNeveshteyVaznCharby.Text = "وضعیت شما عالی می باشد ( و از در صد ناچیزی از چربی برخوردارید )"
                 ElseIf Darsd > 11 And Darsd < 14 Then
@@ -421,8 +421,8 @@ Partial Public Class MohasebehShakhesha
                     lblNeveshteyVaznCharby.Text = "میزان چربی شما بسیار فراتر از مقدار مجاز می باشد "
                 End If
 
-            ' Not Zan is False, so this case takes every call where Mard is False.
-            Case Not Zan
+            ' Not Mardan is False, so this case takes every call where Mard is False.
+            Case Not Mardan
                 If Darsd < 16 Then
                     lblNeveshteyVaznCharby.Text = "وضعیت شما عالی می باشد ( و از در صد ناچیزی از چربی برخوردارید )"
                 ElseIf Darsd >= 16 And Darsd < 20 Then
@@ -438,7 +438,7 @@ Partial Public Class MohasebehShakhesha
         End Select
         ' The lean weight uses the rounded percentage and the weight already rounded to whole
         ' kilograms. For example, 20% at 80 kg gives (100 - 20) * 80 / 100 = 64.
-        Dim BadanSalem As String = CInt(((100 - CInt(Darsd)) * VaznBadan)) / 100
+        Dim BadanSalem As String = ((100 - CInt(Darsd)) * VaznBadan) / 100
         lblVaznCharby.Text = "وزن بدون چربی شما برابر است با " & BadanSalem
         If lblVaznCharby.Visible = False Then
             lblVaznCharby.Visible = True
@@ -558,7 +558,7 @@ Partial Public Class MohasebehShakhesha
 
             Case 0 'Mard
                 ' Text values are converted implicitly to Single. Index 0 passes True, which
-                ' selects the Zan branch.
+                ' selects the Mardan branch.
                 MohasebhMasrafKalory(txtSenMasrafKaolry.Text, txtVAznMasrafKalory.Text, txtGhadMasrafKalory.Text, True)
 
             Case 1 'Zan
@@ -569,18 +569,18 @@ Partial Public Class MohasebehShakhesha
     End Sub
 
     Private Sub MohasebhMasrafKalory(ByVal Sen As Single, ByVal Vazn As Single, ByVal Ghad As Single, ByVal Mard As Boolean)
-        Const Zan As Boolean = True
+        Const Mardan As Boolean = True
         Dim MasrafKalory As Single = 0
 
         Select Case Mard
 
-            ' Zan is True, so combo index 0 (passed as True) gets the 13.7 / 5 / 6.8 / 66
+            ' Mardan is True, so combo index 0 (passed as True) gets the 13.7 / 5 / 6.8 / 66
             ' coefficients. For age 30, 70 kg and 175 cm: 959 + 875 - 204 + 66 = 1696. The other
             ' branch gives 672 + 315 - 141 + 655 = 1501.
-            Case Zan
+            Case Mardan
                 MasrafKalory = 13.7 * Vazn + (5 * Ghad - 6.8 * Sen) + 66
 
-            Case Not Zan
+            Case Not Mardan
                 MasrafKalory = 9.6 * Vazn + (1.8 * Ghad - 4.7 * Sen) + 655
 
         End Select

@@ -57,7 +57,7 @@ Partial Public Class MohasebehShakhesha
         Dim MohasebehShode_kamar As Single = 4.15 * OmumiDorKamar
         Dim MohasebehShode_vazn As Single = 1.082 * OmumiVazn
 
-        Dim DarsadChaghy As Single = 0
+        Dim VaznBedoonCharby As Single = 0
         Dim MohasebehShode_darsadcharbi As Single = 0
         Select Case cboJensiat1TodeyeAzoleh.SelectedIndex
             Case 0
@@ -72,14 +72,14 @@ Partial Public Class MohasebehShakhesha
 
         ' Uses the typed kilograms, not pounds, so lean mass comes out in kilograms: 70 * (100 -
         ' 23.34) / 100 = 53.66.
-        DarsadChaghy = CSng(txtVazn1TodeyeAzoleh.Text) * (100 - MohasebehShode_darsadcharbi) / 100
+        VaznBedoonCharby = CSng(txtVazn1TodeyeAzoleh.Text) * (100 - MohasebehShode_darsadcharbi) / 100
 
         ' CInt rounds halves to even, so 53.66 shows 54 and 52.5 would show 52.
-        lblJavabTodeyeAzoleh1.Text = "شاخص توده ی عضله ی شما برابر " & CInt(DarsadChaghy) & " می باشد"
+        lblJavabTodeyeAzoleh1.Text = "شاخص توده ی عضله ی شما برابر " & CInt(VaznBedoonCharby) & " می باشد"
         If lblJavabTodeyeAzoleh1.Visible = False Then lblJavabTodeyeAzoleh1.Visible = True
 
         MohasebehShode_darsadcharbi = 0
-        DarsadChaghy = 0
+        VaznBedoonCharby = 0
     End Sub
 
     Private Sub btnMohasebehTodeyeAzoleh2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMohasebehTodeyeAzoleh2.Click
@@ -88,8 +88,8 @@ Partial Public Class MohasebehShakhesha
         Dim OmumiVazn As Single = txtVazn2TodeyeAzoleh.Text
         ' Height and weight are squared separately so the ratio below is (weight / height)
         ' squared.
-        Dim OmumiGhad As Single = CSng(txtGhad1TodeyeAzoleh.Text) * CSng(txtGhad1TodeyeAzoleh.Text)
-        Dim Shakhes_vazn_ghad As Single = OmumiVazn * OmumiVazn
+        Dim MajzoorGhad As Single = CSng(txtGhad1TodeyeAzoleh.Text) * CSng(txtGhad1TodeyeAzoleh.Text)
+        Dim MajzoorVazn As Single = OmumiVazn * OmumiVazn
 
         Dim ShakhesBadam As Single = 0
 
@@ -98,17 +98,17 @@ Partial Public Class MohasebehShakhesha
                 ' Example, index 0 with 70 kg and 175 cm: 4900 / 30625 = 0.16, 77 - 20.48 = 56.52,
                 ' shown as 57. Math.Abs turns a negative result, from high weight for the height,
                 ' into a positive one.
-                ShakhesBadam = Math.Abs(CDec(1.1 * OmumiVazn - 128 * (Shakhes_vazn_ghad / OmumiGhad)))
+                ShakhesBadam = Math.Abs(CDec(1.1 * OmumiVazn - 128 * (MajzoorVazn / MajzoorGhad)))
             Case 1
-                ShakhesBadam = Math.Abs(CDec(1.07 * OmumiVazn - 148 * (Shakhes_vazn_ghad / OmumiGhad)))
+                ShakhesBadam = Math.Abs(CDec(1.07 * OmumiVazn - 148 * (MajzoorVazn / MajzoorGhad)))
         End Select
 
         lblJavabTodeyeAzoleh2.Text = "شاخص توده ی عضله ی شما برابر " & CInt(ShakhesBadam) & " می باشد"
         If lblJavabTodeyeAzoleh2.Visible = False Then lblJavabTodeyeAzoleh2.Visible = True
 
         OmumiVazn = 0
-        OmumiGhad = 0
-        Shakhes_vazn_ghad = 0
+        MajzoorGhad = 0
+        MajzoorVazn = 0
         ShakhesBadam = 0
     End Sub
 
