@@ -15,7 +15,7 @@ Module DateConvertor
     Public NamMahHijri = New String() {"", "محرم", "صفر", "ربیع الاول", "ربیع الثانی", "جمادی الاول", "جمادی الثانی", "رجب", "شعبان", "رمضان", "شوال", "ذیقعده", "ذیحجه"}
     Public NamMahMildi = New String() {"", "ژانویه", "فوریه", "مارس", "آوریل", "می", "ژوئن", "جولای", "آگوست", "سپتامبر", "اکتبر", "نوامبر", "دسامبر"}
     ''' <summary>
-    ''' The members match the Case numbers in ShamsiToMiladi and ShamsiToHejri. 0, the full "y/m/d"
+    ''' The output types of ShamsiToMiladi and ShamsiToHejri. 0, the full "y/m/d"
     ''' text, has no member.
     ''' </summary>
     Public Enum TypeKhoroji
@@ -34,25 +34,25 @@ Module DateConvertor
         On Error Resume Next
         Dim MnamMah() As String = New String() {"", "ژانویه", "فوریه", "مارس", "آوریل", "می", "ژوئن", "جولای", "آگوست", "سپتامبر", "اکتبر", "نوامبر", "دسامبر"}
         Dim Dte As New DateTime(y, m, d, New PersianCalendar)
-        Dim Ghamry As New GregorianCalendar
+        Dim Miladi As New GregorianCalendar
         Select Case Type
             ' Type 0 gives year first. Type 6 and the other converters give day first.
             Case 0
-                ShamsiToMiladi = Ghamry.GetYear(Dte) & "/" & Ghamry.GetMonth(Dte) & "/" & Ghamry.GetDayOfMonth(Dte)
-            Case 1
-                ShamsiToMiladi = Ghamry.GetDayOfMonth(Dte)
-            Case 2
-                ShamsiToMiladi = Ghamry.GetMonth(Dte)
-            Case 3
+                ShamsiToMiladi = Miladi.GetYear(Dte) & "/" & Miladi.GetMonth(Dte) & "/" & Miladi.GetDayOfMonth(Dte)
+            Case TypeKhoroji.Rooz
+                ShamsiToMiladi = Miladi.GetDayOfMonth(Dte)
+            Case TypeKhoroji.Mah
+                ShamsiToMiladi = Miladi.GetMonth(Dte)
+            Case TypeKhoroji.NamMah
                 ' MonthName uses the current culture's names, not MnamMah.
-                ShamsiToMiladi = MonthName(Ghamry.GetMonth(Dte), False)
-            Case 4
-                ShamsiToMiladi = Ghamry.GetYear(Dte)
-            Case 5
+                ShamsiToMiladi = MonthName(Miladi.GetMonth(Dte), False)
+            Case TypeKhoroji.sal
+                ShamsiToMiladi = Miladi.GetYear(Dte)
+            Case TypeKhoroji.ChandomNamMahSal4
                 ' MnamMah has an empty slot 0, so the Gregorian month number indexes it directly.
-                ShamsiToMiladi = Ghamry.GetDayOfMonth(Dte) & " " & MnamMah(Ghamry.GetMonth(Dte)) & " " & Ghamry.GetYear(Dte)
-            Case 6
-                ShamsiToMiladi = Ghamry.GetDayOfMonth(Dte) & "/" & Ghamry.GetMonth(Dte) & "/" & Ghamry.GetYear(Dte)
+                ShamsiToMiladi = Miladi.GetDayOfMonth(Dte) & " " & MnamMah(Miladi.GetMonth(Dte)) & " " & Miladi.GetYear(Dte)
+            Case TypeKhoroji.ChandomMahSal4
+                ShamsiToMiladi = Miladi.GetDayOfMonth(Dte) & "/" & Miladi.GetMonth(Dte) & "/" & Miladi.GetYear(Dte)
             Case Else
                 Return Nothing
         End Select
@@ -109,17 +109,17 @@ Module DateConvertor
             Case 0
                 ' The day and month parts have no zero padding, for example "1445/9/3".
                 ShamsiToHejri = Hejri.GetYear(Dte) & "/" & Hejri.GetMonth(Dte) & "/" & Hejri.GetDayOfMonth(Dte)
-            Case 1
+            Case TypeKhoroji.Rooz
                 ShamsiToHejri = Hejri.GetDayOfMonth(Dte)
-            Case 2
+            Case TypeKhoroji.Mah
                 ShamsiToHejri = Hejri.GetMonth(Dte)
-            Case 3
+            Case TypeKhoroji.NamMah
                 ShamsiToHejri = MnamMah(Hejri.GetMonth(Dte))
-            Case 4
+            Case TypeKhoroji.sal
                 ShamsiToHejri = Hejri.GetYear(Dte)
-            Case 5
+            Case TypeKhoroji.ChandomNamMahSal4
                 ShamsiToHejri = Hejri.GetDayOfMonth(Dte) & " " & MnamMah(Hejri.GetMonth(Dte)) & " " & Hejri.GetYear(Dte)
-            Case 6
+            Case TypeKhoroji.ChandomMahSal4
                 ShamsiToHejri = Hejri.GetDayOfMonth(Dte) & "/" & Hejri.GetMonth(Dte) & "/" & Hejri.GetYear(Dte)
             Case Else
                 Return Nothing
@@ -199,7 +199,7 @@ Module DateConvertor
         End Try
         Dim TedadMahehayGhamry As String = ReadXml.ReadNode("/Taghvim" & SalShamsi & "/M" & MahShamsi & "/TedadMahehayGhamry")
         Dim BazehMahGhamary() As String
-        Dim AddRooz As Integer = 0, AddMah As Integer = 0
+        Dim AddRooz As Integer = 0, ShoroBazeh As Integer = 0
         ' TedadMahehayGhamry is converted to Integer implicitly, and nothing below handles an
         ' error, so conversion failures reach the caller.
         For I As Integer = 1 To TedadMahehayGhamry
@@ -208,7 +208,7 @@ Module DateConvertor
                 SalGhamary = ReadXml.ReadNode("/Taghvim" & SalShamsi & "/M" & MahShamsi & "/Mah" & I & "/SalGhamry")
                 MahGhamary = ReadXml.ReadNode("/Taghvim" & SalShamsi & "/M" & MahShamsi & "/Mah" & I & "/ShomarehMah")
                 AddRooz = ReadXml.ReadNode("/Taghvim" & SalShamsi & "/M" & MahShamsi & "/Mah" & I & "/AddShoroMahGhamary")
-                AddMah = BazehMahGhamary(0)
+                ShoroBazeh = BazehMahGhamary(0)
                 Exit For
             End If
         Next
@@ -216,7 +216,7 @@ Module DateConvertor
         ' AddShoroMahGhamary + RoozShamsi - start. For example, range 5-29, AddShoroMahGhamary 1
         ' and day 10 give 6. If no range matched, start and offset are 0, so RoozGhamary equals
         ' RoozShamsi and the year and month keep the caller's values.
-        For I As Integer = AddMah To RoozShamsi
+        For I As Integer = ShoroBazeh To RoozShamsi
             AddRooz += 1
         Next
         RoozGhamary = AddRooz - 1

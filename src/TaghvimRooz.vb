@@ -18,13 +18,13 @@ Public Class TaghvimRooz
         Dim rndDriver As Random = New Random()
         ' Random.Next excludes its upper bound, so the first poem is 1 to 314; poem 315 is reached
         ' only by paging with the arrows.
-        Dim agx As Integer = rndDriver.Next(1, 315)
+        Dim ShomarehSher As Integer = rndDriver.Next(1, 315)
         ReadXML.openXml(MotghayrhayEshteraky.MahlNasbBarnameh & "\purepoem.xml")
         ' Dashes are stripped from each of the four lines, and a line holding one space separates
         ' them.
-        lblSher.Text = Replace(ReadXML.ReadNode("/purepoem/purepoem" & agx & "/M1"), "-", "") & vbNewLine & " " & vbNewLine & Replace(ReadXML.ReadNode("/purepoem/purepoem" & agx & "/M2"), "-", "") & vbNewLine & " " & vbNewLine & Replace(ReadXML.ReadNode("/purepoem/purepoem" & agx & "/M3"), "-", "") & vbNewLine & " " & vbNewLine & Replace(ReadXML.ReadNode("/purepoem/purepoem" & agx & "/M4"), "-", "")
+        lblSher.Text = Replace(ReadXML.ReadNode("/purepoem/purepoem" & ShomarehSher & "/M1"), "-", "") & vbNewLine & " " & vbNewLine & Replace(ReadXML.ReadNode("/purepoem/purepoem" & ShomarehSher & "/M2"), "-", "") & vbNewLine & " " & vbNewLine & Replace(ReadXML.ReadNode("/purepoem/purepoem" & ShomarehSher & "/M3"), "-", "") & vbNewLine & " " & vbNewLine & Replace(ReadXML.ReadNode("/purepoem/purepoem" & ShomarehSher & "/M4"), "-", "")
         ' Tag keeps the current poem number, 1 to 315, which both arrow handlers step from.
-        lblSher.Tag = agx
+        lblSher.Tag = ShomarehSher
     End Sub
 
     Private Sub JamAvaryEtlaatBarayRokhdad()
@@ -64,10 +64,10 @@ Public Class TaghvimRooz
         Dim RoozShamsi As String = (NamMahShamsi & (TaghvimMahaneh1.RoozEntekhaby))
 
         'Namayesh Tarikh Miladi
-        Dim RoozMiladi As String = DateConvertor.ShamsiToMiladi(TaghvimMahaneh1.SalEntekhaby, TaghvimMahaneh1.MahEntekhaby, TaghvimMahaneh1.RoozEntekhaby, DateConvertor.TypeKhoroji.Mah)
-        ' RoozMiladi holds the Gregorian month number as text; Select Case converts it for
+        Dim MahMiladi As String = DateConvertor.ShamsiToMiladi(TaghvimMahaneh1.SalEntekhaby, TaghvimMahaneh1.MahEntekhaby, TaghvimMahaneh1.RoozEntekhaby, DateConvertor.TypeKhoroji.Mah)
+        ' MahMiladi holds the Gregorian month number as text; Select Case converts it for
         ' comparison with the integer cases.
-        Select Case RoozMiladi
+        Select Case MahMiladi
             Case 1
                 NamMahMiladi = "jan"
             Case 2
@@ -97,14 +97,14 @@ Public Class TaghvimRooz
                                                             TaghvimMahaneh1.RoozEntekhaby,
                                                             DateConvertor.TypeKhoroji.ChandomNamMahSal4)
         ' Event key for the Gregorian day, e.g. month 10 day 6 gives "oct6".
-        Dim RoozMiladi2 As String = (NamMahMiladi & DateConvertor.ShamsiToMiladi(TaghvimMahaneh1.SalEntekhaby,
+        Dim RoozMiladi As String = (NamMahMiladi & DateConvertor.ShamsiToMiladi(TaghvimMahaneh1.SalEntekhaby,
                                                                                  TaghvimMahaneh1.MahEntekhaby,
                                                                                  TaghvimMahaneh1.RoozEntekhaby,
                                                                                  DateConvertor.TypeKhoroji.Rooz))
 
         'Namayesh Tarikh Ghamary
 
-        Dim RooZR As String
+        Dim RoozGhamary As String
         ' And evaluates both sides, so the file check runs even when the setting is off. The XML
         ' table is used only when the setting is on and a Taghvim file exists for the selected
         ' Persian year, e.g. Taghvim1399.xml.
@@ -147,14 +147,14 @@ Public Class TaghvimRooz
             ' The shown month name comes from NamMahHijri; NamMahGhamary is only a key into
             ' Rokhdadha.xml.
             lblTarikhGhamary.Text = GhR & " " & DateConvertor.NamMahHijri(GhM) & " " & GhS
-            RooZR = NamMahGhamary & GhR
+            RoozGhamary = NamMahGhamary & GhR
         Else
-            Dim ClRoozR As String
+            Dim MahGhamary As String
             ' This path passes AdjustHijriDate to the conversion; the XML path does not use it.
-            ClRoozR = DateConvertor.ShamsiToHejri(TaghvimMahaneh1.SalEntekhaby, TaghvimMahaneh1.MahEntekhaby,
+            MahGhamary = DateConvertor.ShamsiToHejri(TaghvimMahaneh1.SalEntekhaby, TaghvimMahaneh1.MahEntekhaby,
                                                   TaghvimMahaneh1.RoozEntekhaby, MotghayrhayEshteraky.AdjustHijriDate,
                                                   DateConvertor.TypeKhoroji.Mah)
-            Select Case ClRoozR
+            Select Case MahGhamary
                 Case 1
                     NamMahGhamary = "moharam"
                 Case 2
@@ -184,7 +184,7 @@ Public Class TaghvimRooz
                                                             TaghvimMahaneh1.RoozEntekhaby,
                                                             MotghayrhayEshteraky.AdjustHijriDate,
                                                             DateConvertor.TypeKhoroji.ChandomNamMahSal4)
-            RooZR = NamMahGhamary & DateConvertor.ShamsiToHejri(TaghvimMahaneh1.SalEntekhaby, TaghvimMahaneh1.MahEntekhaby,
+            RoozGhamary = NamMahGhamary & DateConvertor.ShamsiToHejri(TaghvimMahaneh1.SalEntekhaby, TaghvimMahaneh1.MahEntekhaby,
                                                                 TaghvimMahaneh1.RoozEntekhaby,
                                                                 MotghayrhayEshteraky.AdjustHijriDate,
                                                                 DateConvertor.TypeKhoroji.Rooz)
@@ -192,11 +192,11 @@ Public Class TaghvimRooz
         End If
 
         ' Namayesh Rokhdad
-        lblRokhdad.Text = GetRokhdad(NamMahShamsi, RoozShamsi, NamMahMiladi, RoozMiladi2, NamMahGhamary, RooZR)
+        lblRokhdad.Text = GetRokhdad(NamMahShamsi, RoozShamsi, NamMahMiladi, RoozMiladi, NamMahGhamary, RoozGhamary)
 
     End Sub
 
-    Private Function GetRokhdad(ByVal NamMahShamsi As String, ByVal RoozShamsi As String, ByVal NamMahMiladi As String, ByVal RoozMiladi As String, ByVal NamMahGhamary As String, ByVal RooZR As String) As String
+    Private Function GetRokhdad(ByVal NamMahShamsi As String, ByVal RoozShamsi As String, ByVal NamMahMiladi As String, ByVal RoozMiladi As String, ByVal NamMahGhamary As String, ByVal RoozGhamary As String) As String
         ' This replaces purepoem.xml as the file ReadXML reads from, so the arrow handlers open
         ' the poem file again before reading.
         ReadXML.openXml(MotghayrhayEshteraky.MahlNasbBarnameh & "\Rokhdadha.xml")
@@ -208,7 +208,7 @@ Public Class TaghvimRooz
         ' Rokhdadha.xml.
         RkhdR = ReadXML.ReadNode("/Rokhdad/" & NamMahShamsi & "/" & RoozShamsi & "/" & "koli")
         RkhdM = ReadXML.ReadNode("/Rokhdad/" & NamMahMiladi & "/" & RoozMiladi & "/" & "koli")
-        RkhdGh = ReadXML.ReadNode("/Rokhdad/" & NamMahGhamary & "/" & RooZR & "/" & "koli")
+        RkhdGh = ReadXML.ReadNode("/Rokhdad/" & NamMahGhamary & "/" & RoozGhamary & "/" & "koli")
 
         ' Compared by late binding, so a Nothing result also counts as empty here.
         If RkhdR = "" And RkhdM = "" And RkhdGh = "" Then
