@@ -12,30 +12,30 @@ Public Class RoozShomarElmeyFarhangy
         Dim NEshanNevisehy = ReadNode("/RoozshomarElmeyVaFarhangy/test")
         Dim i As Integer = InStr(NEshanNevisehy, "src=", CompareMethod.Text)
         If i > 0 Then
-            Dim n As String = Mid(NEshanNevisehy, i)
-            Dim m As String
-            Dim Len1 As Integer = InStr(n, ".")
+            Dim AzSrc As String = Mid(NEshanNevisehy, i)
+            Dim SrcGhadim As String
+            Dim Len1 As Integer = InStr(AzSrc, ".")
             ' Takes from "src=" to the first "." plus 5 characters, which assumes a three-letter
             ' extension. For src="pics/a.jpg"> this gives 17 characters, ending after the closing
             ' quote.
-            m = Mid(NEshanNevisehy, i, Len1 + 5)
-            Dim j As Integer = InStrRev(m, "/")
+            SrcGhadim = Mid(NEshanNevisehy, i, Len1 + 5)
+            Dim j As Integer = InStrRev(SrcGhadim, "/")
             Dim imagem As String
             ' The src value must contain "/". Otherwise j is 0 and Mid throws.
-            Dim x As String = Mid(m, j)
+            Dim AkharSrc As String = Mid(SrcGhadim, j)
             ' Drops the leading "/" and the last two characters, so "/a.jpg"">" gives "a.jpg".
-            imagem = Mid(x, 2, Len(x) - 3)
+            imagem = Mid(AkharSrc, 2, Len(AkharSrc) - 3)
             Len1 = Nothing
             j = Nothing
-            x = Nothing
-            Dim K As String = "src=""file:///" & MahlNasbBarnameh & "\RoozShomarElmeyVaFarhangy\" & imagem & """"
-            ' Replace swaps every occurrence of m, not only the first.
-            WebBrowser1.DocumentText = Replace(NEshanNevisehy, m, K)
-            n = Nothing
-            m = Nothing
+            AkharSrc = Nothing
+            Dim SrcJadid As String = "src=""file:///" & MahlNasbBarnameh & "\RoozShomarElmeyVaFarhangy\" & imagem & """"
+            ' Replace swaps every occurrence of SrcGhadim, not only the first.
+            WebBrowser1.DocumentText = Replace(NEshanNevisehy, SrcGhadim, SrcJadid)
+            AzSrc = Nothing
+            SrcGhadim = Nothing
             i = Nothing
             NEshanNevisehy = Nothing
-            K = Nothing
+            SrcJadid = Nothing
         Else
             WebBrowser1.DocumentText = NEshanNevisehy
         End If

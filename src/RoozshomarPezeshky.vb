@@ -11,7 +11,7 @@ Public Class RoozshomarPezeshky
 #Region "-Sob"
     Public Sub AmadehSazi()
         Dim RoozText As String
-        Dim ShomarehMah As String = Nothing
+        Dim KelidRooz As String = Nothing
         RoozText = Now.Day
         ' Pads the day to two digits so the XML key matches, e.g. day 7 becomes "07".
         Select Case RoozText
@@ -34,39 +34,38 @@ Public Class RoozshomarPezeshky
             Case "9"
                 RoozText = "09"
         End Select
-        Dim TamrinTxt As Integer = Now.Month
         ' The month is an Integer, so each string case is compared as a number and "01" matches 1.
-        Select Case TamrinTxt
+        Select Case Now.Month
             Case "01"
-                ShomarehMah = "jan" & RoozText
+                KelidRooz = "jan" & RoozText
             Case "02"
-                ShomarehMah = "feb" & RoozText
+                KelidRooz = "feb" & RoozText
             Case "03"
-                ShomarehMah = "mar" & RoozText
+                KelidRooz = "mar" & RoozText
             Case "04"
-                ShomarehMah = "apr" & RoozText
+                KelidRooz = "apr" & RoozText
             Case "05"
-                ShomarehMah = "may" & RoozText
+                KelidRooz = "may" & RoozText
             Case "06"
-                ShomarehMah = "jun" & RoozText
+                KelidRooz = "jun" & RoozText
             Case "07"
-                ShomarehMah = "jul" & RoozText
+                KelidRooz = "jul" & RoozText
             Case "08"
-                ShomarehMah = "aug" & RoozText
+                KelidRooz = "aug" & RoozText
             Case "09"
-                ShomarehMah = "sep" & RoozText
+                KelidRooz = "sep" & RoozText
             Case "10"
-                ShomarehMah = "oct" & RoozText
+                KelidRooz = "oct" & RoozText
             Case "11"
-                ShomarehMah = "nov" & RoozText
+                KelidRooz = "nov" & RoozText
             Case "12"
-                ShomarehMah = "dec" & RoozText
+                KelidRooz = "dec" & RoozText
         End Select
 
         Call openXml(MahlNasbBarnameh & "/RoozShomar.xml")
         ' The node name is the month abbreviation plus the two-digit day. For 7 March it is
         ' /RoozShomar/mar07.
-        txtRoozShomar.Text = ReadNode("/RoozShomar/" & ShomarehMah)
+        txtRoozShomar.Text = ReadNode("/RoozShomar/" & KelidRooz)
         lblTarikhMiladi.Text = MiladiDate.GetDayOfMonth(Now).ToString & " " & DateConvertor.NamMahMildi(MiladiDate.GetMonth(Now))
         ' NamMahShamsi gets a zero-based month (1..12 becomes 0..11), while NamMahMildi gets the
         ' month unchanged.
