@@ -28,18 +28,18 @@ Public Class EntekhabKetab
             MessageBox.Show("هیچ داستان کوتاهی وجود ندارد", "توجه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             Exit Sub
         End If
-        Dim Lecelotor As String()
+        Dim Ajza As String()
         Dim NamLatinDastanak As String
         Dim NamFarsiDastanak As String
         Dim BarChasb As String
         lstKetab.Items.Clear()
         txtJostejoo.AutoCompleteCustomSource.Clear()
         For Each item As String In searchResults
-            Lecelotor = Split(item.Replace("/", "\"), "\")
+            Ajza = Split(item.Replace("/", "\"), "\")
             ' Strips the last four characters (the ".xml" extension), so "Golha.xml" gives
             ' "Golha". This name is also the root element of the file, as the node paths below
             ' show.
-            NamLatinDastanak = Mid(Lecelotor(UBound(Lecelotor)), 1, Len(Lecelotor(UBound(Lecelotor))) - 4)
+            NamLatinDastanak = Mid(Ajza(UBound(Ajza)), 1, Len(Ajza(UBound(Ajza))) - 4)
             ReadXML.openXml(item)
             NamFarsiDastanak = ReadXML.ReadNode(("/" & NamLatinDastanak) & "/NamFarsi")
             BarChasb = ReadXML.ReadNode(("/" & NamLatinDastanak) & "/BarChasb")
@@ -48,14 +48,14 @@ Public Class EntekhabKetab
             ' 2, so no field may contain "|".
             txtJostejoo.AutoCompleteCustomSource.Add(NamLatinDastanak & "|" & NamFarsiDastanak & "|" & BarChasb)
         Next
-        Lecelotor = Nothing
+        Ajza = Nothing
         lblTedadKetab.Text = lstKetab.Items.Count
     End Sub
 
     Public Sub ChidanKetabDarGhafaseh()
         lstVGhafaseh.Items.Clear()
-        Dim tempMyStr As String()
-        tempMyStr = Nothing
+        Dim Ajza As String()
+        Ajza = Nothing
 
         Dim AsliLstItem1 As System.Windows.Forms.ListViewItem
 
@@ -63,10 +63,10 @@ Public Class EntekhabKetab
             For i As Integer = 0 To My.Settings.Ketab1Setareh.Count - 1
                 ' Shelf settings hold "latin|farsi" strings. The latin name goes in Tag for
                 ' opening and deleting.
-                tempMyStr = Split(My.Settings.Ketab1Setareh(i).ToString(), "|")
+                Ajza = Split(My.Settings.Ketab1Setareh(i).ToString(), "|")
                 AsliLstItem1 = New System.Windows.Forms.ListViewItem
-                AsliLstItem1.Tag = tempMyStr(0)
-                AsliLstItem1.Text = tempMyStr(1)
+                AsliLstItem1.Tag = Ajza(0)
+                AsliLstItem1.Text = Ajza(1)
                 ' The groups come from the designer's AddRange order: 0 is three stars, 1 is two
                 ' stars and 2 is one star. Reordering them there changes which shelf each setting
                 ' lands in.
@@ -77,10 +77,10 @@ Public Class EntekhabKetab
 
         If My.Settings.Ketab2Setareh Is Nothing = False Then
             For i As Integer = 0 To My.Settings.Ketab2Setareh.Count - 1
-                tempMyStr = Split(My.Settings.Ketab2Setareh(i).ToString(), "|")
+                Ajza = Split(My.Settings.Ketab2Setareh(i).ToString(), "|")
                 AsliLstItem1 = New System.Windows.Forms.ListViewItem
-                AsliLstItem1.Tag = tempMyStr(0)
-                AsliLstItem1.Text = tempMyStr(1)
+                AsliLstItem1.Tag = Ajza(0)
+                AsliLstItem1.Text = Ajza(1)
                 AsliLstItem1.Group = lstVGhafaseh.Groups(1)
                 lstVGhafaseh.Items.Add(AsliLstItem1)
             Next
@@ -88,10 +88,10 @@ Public Class EntekhabKetab
 
         If My.Settings.Ketab3Setareh Is Nothing = False Then
             For i As Integer = 0 To My.Settings.Ketab3Setareh.Count - 1
-                tempMyStr = Split(My.Settings.Ketab3Setareh(i).ToString(), "|")
+                Ajza = Split(My.Settings.Ketab3Setareh(i).ToString(), "|")
                 AsliLstItem1 = New System.Windows.Forms.ListViewItem
-                AsliLstItem1.Tag = tempMyStr(0)
-                AsliLstItem1.Text = tempMyStr(1)
+                AsliLstItem1.Tag = Ajza(0)
+                AsliLstItem1.Text = Ajza(1)
                 AsliLstItem1.Group = lstVGhafaseh.Groups(0)
                 lstVGhafaseh.Items.Add(AsliLstItem1)
             Next
@@ -102,35 +102,35 @@ Public Class EntekhabKetab
         e.DrawBackground()
         ' An empty list is painted with index -1, which has no item to draw.
         If e.Index = -1 Then Exit Sub
-        Dim x As New StringFormat
-        x.LineAlignment = StringAlignment.Center
-        x.Alignment = StringAlignment.Far
+        Dim GhalebMatn As New StringFormat
+        GhalebMatn.LineAlignment = StringAlignment.Center
+        GhalebMatn.Alignment = StringAlignment.Far
         ' Digits are drawn with the national digits of culture 1065 (Persian).
-        x.SetDigitSubstitution(1065, StringDigitSubstitute.National)
+        GhalebMatn.SetDigitSubstitution(1065, StringDigitSubstitute.National)
 
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             ' The fixed 266x30 size matches the designer's ColumnWidth and ItemHeight. Change them
             ' together.
             Dim InpRec As New Rectangle(e.Bounds.Left, e.Bounds.Top, 266, 30)
             e.Graphics.DrawImageUnscaledAndClipped(My.Resources.HighLightEntekhabKetab, InpRec)
-            e.Graphics.DrawString(lstKetab.GetItemText(lstKetab.Items(e.Index)), e.Font, Brushes.DarkOrchid, e.Bounds, x)
+            e.Graphics.DrawString(lstKetab.GetItemText(lstKetab.Items(e.Index)), e.Font, Brushes.DarkOrchid, e.Bounds, GhalebMatn)
         Else
-            e.Graphics.DrawString(lstKetab.GetItemText(lstKetab.Items(e.Index)), e.Font, Brushes.Black, e.Bounds, x)
+            e.Graphics.DrawString(lstKetab.GetItemText(lstKetab.Items(e.Index)), e.Font, Brushes.Black, e.Bounds, GhalebMatn)
         End If
         e.DrawFocusRectangle()
     End Sub
 
     Private Sub lstKetab_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lstKetab.KeyPress
         If e.KeyChar = vbCr And lstKetab.SelectedIndex <> -1 Then
-            Dim Lecelotor As String()
-            Lecelotor = Nothing
+            Dim Ajza As String()
+            Ajza = Nothing
             Dim DastanakST As String = Nothing
             For i = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
                 DastanakST = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
                 ' The first entry whose title (field 1) is the selected title wins.
-                Lecelotor = Split(DastanakST, "|")
-                If Lecelotor(1) = lstKetab.Text Then
-                    RaiseEvent DastanakEntekhabShod(Lecelotor(0), txtJostejoo.AutoCompleteCustomSource)
+                Ajza = Split(DastanakST, "|")
+                If Ajza(1) = lstKetab.Text Then
+                    RaiseEvent DastanakEntekhabShod(Ajza(0), txtJostejoo.AutoCompleteCustomSource)
                     Exit Sub
                 End If
             Next
@@ -140,15 +140,15 @@ Public Class EntekhabKetab
     Private Sub lstKetab_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstKetab.MouseDoubleClick
         If lstKetab.SelectedIndex = -1 Then Exit Sub
 
-        Dim Lecelotor As String()
-        Lecelotor = Nothing
+        Dim Ajza As String()
+        Ajza = Nothing
         Dim DastanakST As String = Nothing
 
         For i = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
             DastanakST = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
-            Lecelotor = Split(DastanakST, "|")
-            If Lecelotor(1) = lstKetab.Text Then
-                RaiseEvent DastanakEntekhabShod(Lecelotor(0), txtJostejoo.AutoCompleteCustomSource)
+            Ajza = Split(DastanakST, "|")
+            If Ajza(1) = lstKetab.Text Then
+                RaiseEvent DastanakEntekhabShod(Ajza(0), txtJostejoo.AutoCompleteCustomSource)
                 Exit Sub
             End If
         Next
@@ -157,8 +157,8 @@ Public Class EntekhabKetab
     Private Sub lstKetab_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstKetab.SelectedIndexChanged
         If lstKetab.SelectedIndex = -1 Then Exit Sub
 
-        Dim Lecelotor As String()
-        Lecelotor = Nothing
+        Dim Ajza As String()
+        Ajza = Nothing
         Dim DastanakST As String = Nothing
 
         For i = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
@@ -166,18 +166,18 @@ Public Class EntekhabKetab
             ' This uses the same title match as opening, so the details shown belong to the entry
             ' that Enter or double-click would open.
             If Split(DastanakST, "|")(1) = lstKetab.Text Then
-                Lecelotor = Split(DastanakST, "|")
+                Ajza = Split(DastanakST, "|")
                 Exit For
             End If
         Next
 
-        lblNamKetab.Text = Lecelotor(1)
-        lblBarchasb.Text = Lecelotor(2)
+        lblNamKetab.Text = Ajza(1)
+        lblBarchasb.Text = Ajza(2)
 
-        ReadXML.openXml(MahlNasbBarnameh & "\KetabKhaneh\" & Lecelotor(0) & ".xml")
-        lblGerdAvarandeh.Text = ReadXML.ReadNode(("/" & Lecelotor(0)) & "/Gerdavarandeh")
-        llblManba.Text = ReadXML.ReadNode(("/" & Lecelotor(0)) & "/Manba")
-        Lecelotor = Nothing
+        ReadXML.openXml(MahlNasbBarnameh & "\KetabKhaneh\" & Ajza(0) & ".xml")
+        lblGerdAvarandeh.Text = ReadXML.ReadNode(("/" & Ajza(0)) & "/Gerdavarandeh")
+        llblManba.Text = ReadXML.ReadNode(("/" & Ajza(0)) & "/Manba")
+        Ajza = Nothing
     End Sub
 
     Private Sub llblManba_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblManba.LinkClicked
@@ -206,7 +206,7 @@ Public Class EntekhabKetab
     End Sub
 
     Private Sub txtJostejoo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtJostejoo.TextChanged
-        Dim Lecelotor As String() = Nothing
+        Dim Ajza As String() = Nothing
         Dim item As String = Nothing
         lblBarchasb.Text = Nothing
         lblGerdAvarandeh.Text = Nothing
@@ -217,8 +217,8 @@ Public Class EntekhabKetab
         If txtJostejoo.Text = "" Then
             For i As Integer = 0 To txtJostejoo.AutoCompleteCustomSource.Count - 1
                 item = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
-                Lecelotor = Split(item, "|")
-                lstKetab.Items.Add(Lecelotor(1))
+                Ajza = Split(item, "|")
+                lstKetab.Items.Add(Ajza(1))
             Next
             lblTedadKetab.Text = lstKetab.Items.Count
             Exit Sub
@@ -228,8 +228,8 @@ Public Class EntekhabKetab
             item = txtJostejoo.AutoCompleteCustomSource.Item(i).ToString
             ' The search covers the latin name, the title and the tag, ignoring case.
             If InStr(1, item, txtJostejoo.Text, vbTextCompare) Then
-                Lecelotor = Split(item, "|")
-                lstKetab.Items.Add(Lecelotor(1))
+                Ajza = Split(item, "|")
+                lstKetab.Items.Add(Ajza(1))
             End If
         Next
         lblTedadKetab.Text = lstKetab.Items.Count

@@ -11,14 +11,14 @@ Public Class NamyeshKetab
     Dim DarHalAmadehSazi As Boolean
 
     Public Sub AmadehSazi(ByVal NamLatinDastanak As String, ByVal FehrstKetabha As System.Windows.Forms.AutoCompleteStringCollection)
-        Dim Lecelotor As String()
+        Dim Ajza As String()
         Dim NamFarsiDastanak As String = Nothing
         ' The title is the index entry ("latin|farsi|tag") whose first field is the latin name.
         If FehrstKetabha Is Nothing = False Then
             For i As Integer = 0 To FehrstKetabha.Count - 1
-                Lecelotor = Split(FehrstKetabha.Item(i), "|")
-                If Lecelotor(0) = NamLatinDastanak Then
-                    NamFarsiDastanak = Lecelotor(1)
+                Ajza = Split(FehrstKetabha.Item(i), "|")
+                If Ajza(0) = NamLatinDastanak Then
+                    NamFarsiDastanak = Ajza(1)
                     Exit For
                 End If
             Next
