@@ -70,7 +70,7 @@ Public Class BeRoozResan
         ProgressBar2.Value = ProgressBar2.Minimum
         lstUpdate.Items.Clear()
         Dim NamKetabhayMojod, NamAzmoonhayMojod As String
-        Dim tedadKetabhayMojod, tedadAzmoonhayMojod As Integer
+        Dim tedadKetabhayFehrest, tedadAzmoonhayFehrest As Integer
         Dim ketabTaze, Azmoontaze As String
         NamKetabhayMojod = Nothing
 
@@ -79,13 +79,13 @@ Public Class BeRoozResan
         ketabTaze = Nothing
 
         'cheking ketab file
-        tedadKetabhayMojod = ReadXML.ReadNode("/LastSSL/Ketab/Info/Tedad")
-        For H = 1 To tedadKetabhayMojod
+        tedadKetabhayFehrest = ReadXML.ReadNode("/LastSSL/Ketab/Info/Tedad")
+        For H = 1 To tedadKetabhayFehrest
             ketabTaze = ReadXML.ReadNode("/LastSSL/Ketab/Ketab" & H & "/NamLatin")
             If InStr(NamKetabhayMojod, "'" & ketabTaze & "',") = 0 AndAlso DarPoosheh(MotghayrhayEshteraky.MahlNasbBarnameh & "\KetabKhaneh", ketabTaze) Then
                 Dim lvi As New ListViewItem(ReadXML.ReadNode("/LastSSL/Ketab/Ketab" & H & "/NamFarsi"), lstUpdate.Groups(0))
                 lvi.SubItems.Add(ReadXML.ReadNode("/LastSSL/Ketab/Ketab" & H & "/Size"))
-                ' Tag holds "Farsi name,Latin name,link,size". Timer2_Tick splits it on commas and
+                ' Tag holds "Farsi name,Latin name,link,size". tmrDaryfat_Tick splits it on commas and
                 ' reads indices 0 to 3, so a comma inside any field shifts those indices.
                 lvi.Tag = lvi.Text & "," & ketabTaze & "," & ReadXML.ReadNode("/LastSSL/Ketab/Ketab" & H & "/Link") & "," & ReadXML.ReadNode("/LastSSL/Ketab/Ketab" & H & "/Size")
                 lstUpdate.Items.AddRange(New ListViewItem() {lvi})
@@ -94,10 +94,10 @@ Public Class BeRoozResan
         lstUpdate.Groups(0).Header = "داستان کوتاه(" & lstUpdate.Groups(0).Items.Count & ")"
         'checking azmoon files
         ketabTaze = Nothing
-        tedadKetabhayMojod = 0
+        tedadKetabhayFehrest = 0
         Azmoontaze = Nothing
-        tedadAzmoonhayMojod = ReadXML.ReadNode("/LastSSL/Azmoon/Info/Tedad")
-        For H = 1 To tedadAzmoonhayMojod
+        tedadAzmoonhayFehrest = ReadXML.ReadNode("/LastSSL/Azmoon/Info/Tedad")
+        For H = 1 To tedadAzmoonhayFehrest
             Azmoontaze = ReadXML.ReadNode("/LastSSL/Azmoon/Azmoon" & H & "/NamLatin")
             If InStr(NamAzmoonhayMojod, "'" & Azmoontaze & "',") = 0 AndAlso DarPoosheh(MotghayrhayEshteraky.MahlNasbBarnameh & "\Test", Azmoontaze) Then
                 Dim lvi As New ListViewItem(ReadXML.ReadNode("/LastSSL/Azmoon/Azmoon" & H & "/NamFarsi"), lstUpdate.Groups(1))
@@ -108,7 +108,7 @@ Public Class BeRoozResan
         Next
         lstUpdate.Groups(1).Header = "آزمون های روانشناسی(" & lstUpdate.Groups(1).Items.Count & ")"
         Azmoontaze = Nothing
-        tedadAzmoonhayMojod = 0
+        tedadAzmoonhayFehrest = 0
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
@@ -163,7 +163,7 @@ Public Class BeRoozResan
         If e.Error IsNot Nothing Then lblEtlaatFileDaryafty.Text = "از برقراری ارتباط خود اطمینان حاصل کنید . مجددا سعی نمایید ..."
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrDaryfat.Tick
+    Private Sub tmrDaryfat_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrDaryfat.Tick
         ' DownloadFile reports no progress, so the size of the partly written file is polled
         ' instead.
         If BackgroundWorker1.IsBusy Then
