@@ -51,8 +51,7 @@ Public Class Alaghemandyha
         End If
         ' The autocomplete source was copied from the settings, so the exact string is found
         ' there.
-        Dim MyIndex As Integer = My.Settings.AlaghehMandyha.IndexOf(tmpItem)
-        My.Settings.AlaghehMandyha.RemoveAt(MyIndex)
+        My.Settings.AlaghehMandyha.RemoveAt(My.Settings.AlaghehMandyha.IndexOf(tmpItem))
         My.Settings.Save()
         ' Reloads the list and autocomplete source from the saved settings.
         AmadehSazi()
@@ -131,8 +130,7 @@ Public Class Alaghemandyha
     ' Mono sets SelectedIndex, then this text, then highlights the picked item; filtering now
     ' would empty the list under that index and crash.
     If cboJostejoo.SelectedIndex <> -1 AndAlso cboJostejoo.Text = CStr(cboJostejoo.SelectedItem) Then Exit Sub
-    Dim Javab As String = Nothing
-    Dim tmpItem As String = Nothing
+    Dim Onvan As String = Nothing
     Dim tmpArr() As String = Nothing
 
     ' Empty text always restores the full list, even when filtering is off.
@@ -142,8 +140,8 @@ Public Class Alaghemandyha
       For Eidx As Integer = 0 To cboJostejoo.AutoCompleteCustomSource.Count - 1
         tmpArr = Split(cboJostejoo.AutoCompleteCustomSource.Item(Eidx).ToString, "|")
         'aslan be shomareh maghaleh naziaz nadarim
-        Javab = tmpArr(2)
-        cboJostejoo.Items.Add(Javab)
+        Onvan = tmpArr(2)
+        cboJostejoo.Items.Add(Onvan)
       Next Eidx
     End If
 
@@ -157,9 +155,9 @@ Public Class Alaghemandyha
       cboJostejoo.Items.Clear()
       For Eidx As Integer = 0 To cboJostejoo.AutoCompleteCustomSource.Count - 1
         tmpArr = Split(cboJostejoo.AutoCompleteCustomSource.Item(Eidx).ToString, "|")
-        Javab = tmpArr(2)
-        If InStr(1, Javab, cboJostejoo.Text, CompareMethod.Text) Then
-          cboJostejoo.Items.Add(Javab)
+        Onvan = tmpArr(2)
+        If InStr(1, Onvan, cboJostejoo.Text, CompareMethod.Text) Then
+          cboJostejoo.Items.Add(Onvan)
         End If
       Next Eidx
     End If

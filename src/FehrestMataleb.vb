@@ -56,9 +56,8 @@ Public Class FehrestMataleb
             lblMatlabTasadofy5.Text = Nothing
             openXml(MotghayrhayEshteraky.MahlNasbBarnameh & "\" & NamFileXML & ".xml")
             Dim Tedad As Integer = CInt(ReadNode("/" & NamFileXML & "/info/tedad"))
-            Dim BarnamehStr As String = Nothing
-            Dim ArrSharhayMinCurs(4) As String
-            Dim BarnamePish As String = Nothing
+            Dim ArrShomarehMaghalat(4) As String
+            Dim ShomarehTasadofy As String = Nothing
             ' The retry loop needs at least five distinct numbers to draw from, or it never ends.
             ' Below six articles, the first five numbers are used in order instead.
             If Tedad >= 6 Then
@@ -67,33 +66,33 @@ Public Class FehrestMataleb
                     ' titles are distinct. Unfilled slots are still Nothing and never match a
                     ' drawn value.
                     Do
-                        BarnamePish = RandomSelect(Tedad, 1)
-                        Me.Text = BarnamePish
-                    Loop While Array.IndexOf(ArrSharhayMinCurs, BarnamePish) <> -1
-                    ArrSharhayMinCurs(i) = BarnamePish
+                        ShomarehTasadofy = RandomSelect(Tedad, 1)
+                        Me.Text = ShomarehTasadofy
+                    Loop While Array.IndexOf(ArrShomarehMaghalat, ShomarehTasadofy) <> -1
+                    ArrShomarehMaghalat(i) = ShomarehTasadofy
                 Next i
             Else
                 ' Integers are stored into a String array, so these slots hold "1" to "5".
-                ArrSharhayMinCurs(0) = 1
-                ArrSharhayMinCurs(1) = 2
-                ArrSharhayMinCurs(2) = 3
-                ArrSharhayMinCurs(3) = 4
-                ArrSharhayMinCurs(4) = 5
+                ArrShomarehMaghalat(0) = 1
+                ArrShomarehMaghalat(1) = 2
+                ArrShomarehMaghalat(2) = 3
+                ArrShomarehMaghalat(3) = 4
+                ArrShomarehMaghalat(4) = 5
             End If
             ' Builds the title path. For example, file "medicalssl" with number "3" reads
             ' "/medicalssl/medicalssl3/title".
-            lblMatlabTasadofy1.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrSharhayMinCurs(0) & "/title"))
+            lblMatlabTasadofy1.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrShomarehMaghalat(0) & "/title"))
             ' The "file|number" format is split on "|" by the lblMatlabTasadofy click handlers.
             ' Neither part may contain "|".
-            lblMatlabTasadofy1.Tag = NamFileXML & "|" & ArrSharhayMinCurs(0)
-            lblMatlabTasadofy2.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrSharhayMinCurs(1) & "/title"))
-            lblMatlabTasadofy2.Tag = NamFileXML & "|" & ArrSharhayMinCurs(1)
-            lblMatlabTasadofy3.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrSharhayMinCurs(2) & "/title"))
-            lblMatlabTasadofy3.Tag = NamFileXML & "|" & ArrSharhayMinCurs(2)
-            lblMatlabTasadofy4.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrSharhayMinCurs(3) & "/title"))
-            lblMatlabTasadofy4.Tag = NamFileXML & "|" & ArrSharhayMinCurs(3)
-            lblMatlabTasadofy5.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrSharhayMinCurs(4) & "/title"))
-            lblMatlabTasadofy5.Tag = NamFileXML & "|" & ArrSharhayMinCurs(4)
+            lblMatlabTasadofy1.Tag = NamFileXML & "|" & ArrShomarehMaghalat(0)
+            lblMatlabTasadofy2.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrShomarehMaghalat(1) & "/title"))
+            lblMatlabTasadofy2.Tag = NamFileXML & "|" & ArrShomarehMaghalat(1)
+            lblMatlabTasadofy3.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrShomarehMaghalat(2) & "/title"))
+            lblMatlabTasadofy3.Tag = NamFileXML & "|" & ArrShomarehMaghalat(2)
+            lblMatlabTasadofy4.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrShomarehMaghalat(3) & "/title"))
+            lblMatlabTasadofy4.Tag = NamFileXML & "|" & ArrShomarehMaghalat(3)
+            lblMatlabTasadofy5.Text = Trim(ReadNode("/" & NamFileXML & "/" & NamFileXML & ArrShomarehMaghalat(4) & "/title"))
+            lblMatlabTasadofy5.Tag = NamFileXML & "|" & ArrShomarehMaghalat(4)
         Catch ex As Exception
         End Try
 

@@ -328,7 +328,7 @@ Public Class ShortcutFehrestMataleb
     ''' Only makes tabs visible and never hides any. Hiding unused tabs is left to AmadehSaziTabha
     ''' through the TedadTabha setter. A count outside 1 to 4 does nothing here.
     ''' </summary>
-    Private Sub TabNero10_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ShortcutFehrestMataleb_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
 
         Select Case TedadTabhaValue
