@@ -31,7 +31,7 @@ Public Class EntekhabAzmoonRavanShenasy
         End If
         Dim i As Integer
         Dim Azmoon() As String = Nothing
-        Dim NamKhoao As String = Nothing
+        Dim NamFileXmlAzmoon As String = Nothing
 
         For i = 0 To cmbJostejoo.AutoCompleteCustomSource.Count - 1
             Azmoon = Split(cmbJostejoo.AutoCompleteCustomSource(i).ToString, "|")
@@ -39,24 +39,24 @@ Public Class EntekhabAzmoonRavanShenasy
             ' same way before the case-insensitive match. The first entry containing the typed
             ' text wins.
             If InStr(1, ":. " & Azmoon(1) & " .:", cmbJostejoo.Text, CompareMethod.Text) Then
-                NamKhoao = Azmoon(0)
+                NamFileXmlAzmoon = Azmoon(0)
                 Azmoon = Nothing
                 Exit For
             End If
         Next i
-        ReadXML.openXml(MotghayrhayEshteraky.MahlNasbBarnameh & "\Test\" & NamKhoao & ".xml")
+        ReadXML.openXml(MotghayrhayEshteraky.MahlNasbBarnameh & "\Test\" & NamFileXmlAzmoon & ".xml")
 
         ' Only Type 1 fills the labels. Other types set them back to "-".
-        Dim NoaAzmoon As Byte = ReadXML.ReadNode("/" & NamKhoao & "/Info/Type")
+        Dim NoaAzmoon As Byte = ReadXML.ReadNode("/" & NamFileXmlAzmoon & "/Info/Type")
         Select Case NoaAzmoon
             Case 1
 
-                Dim TedadGozineh As String = ReadXML.ReadNode("/" & NamKhoao & "/Info/Selection")
+                Dim TedadGozineh As String = ReadXML.ReadNode("/" & NamFileXmlAzmoon & "/Info/Selection")
                 ' A Selection of 0 is shown as a word instead of a count.
                 If TedadGozineh = "0" Then : TedadGozineh = "متغيير" : End If
-                lblTedadSoalatAzmoon.Text = "تعداد سوالات آزمون : " & ReadXML.ReadNode("/" & NamKhoao & "/Info/Tedad")
+                lblTedadSoalatAzmoon.Text = "تعداد سوالات آزمون : " & ReadXML.ReadNode("/" & NamFileXmlAzmoon & "/Info/Tedad")
                 lblTedadGozinhayHarSoal.Text = "تعداد گزينه هاي هر سوال : " & TedadGozineh
-                lblManbaaAzmoon.Text = "" & ReadXML.ReadNode("/" & NamKhoao & "/Info/Comment")
+                lblManbaaAzmoon.Text = "" & ReadXML.ReadNode("/" & NamFileXmlAzmoon & "/Info/Comment")
 
             Case Else
 
@@ -84,7 +84,7 @@ Public Class EntekhabAzmoonRavanShenasy
         cmbJostejoo.AutoCompleteCustomSource.Clear()
 
         Dim Path() As String
-        Dim NamFile As String = Nothing
+        Dim NamAzmoon As String = Nothing
         Dim NamRoot As String
 
         For Each PathXml As String In searchResults
@@ -93,11 +93,11 @@ Public Class EntekhabAzmoonRavanShenasy
             ' gives "Beck". Each file's root element must carry that name.
             NamRoot = Mid(Path(UBound(Path, 1)), 1, Len(Path(UBound(Path, 1))) - 4)
             ReadXML.openXml(PathXml)
-            NamFile = ReadXML.ReadNode("/" & NamRoot & "/Info/Name")
-            cmbJostejoo.Items.Add(":. " & NamFile & " .:")
+            NamAzmoon = ReadXML.ReadNode("/" & NamRoot & "/Info/Name")
+            cmbJostejoo.Items.Add(":. " & NamAzmoon & " .:")
             ' Entries are stored as "root|name" and only the first two fields are read, so a test
             ' name must not contain "|".
-            cmbJostejoo.AutoCompleteCustomSource.Add(NamRoot & "|" & NamFile)
+            cmbJostejoo.AutoCompleteCustomSource.Add(NamRoot & "|" & NamAzmoon)
         Next
 
         Path = Nothing

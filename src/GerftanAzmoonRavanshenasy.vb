@@ -41,20 +41,20 @@ Public Class GerftanAzmoonRavanshenasy
     ''' Example with mabna 3: "0300" keeps "03", gives 0*1 + 3*3 = 9, and returns "3". The result
     ''' comes back as a string through the Object return.
     ''' </summary>
-    Function mabna_dah(ByVal [add] As String, ByVal mabna As Long, ByVal khoroji As String)
+    Function mabna_dah(ByVal add As String, ByVal mabna As Long, ByVal khoroji As String)
         ' The string must have at least two characters, or Mid gets a negative length and throws.
         ' With exactly two characters the sum is 0. Every kept character must be a digit for CInt.
-        [add] = Mid([add], 1, Len([add]) - 2)
-        [add] = StrReverse([add])
+        add = Mid(add, 1, Len(add) - 2)
+        add = StrReverse(add)
         Dim a, valMabna, khorojiMabna As Integer
         khorojiMabna = 0
-        For a = 1 To Len([add])
-            valMabna = CInt(Mid(StrReverse([add]), a, 1))
+        For a = 1 To Len(add)
+            valMabna = CInt(Mid(StrReverse(add), a, 1))
             khorojiMabna = khorojiMabna + (mabna ^ (a - 1)) * valMabna
         Next a
         ' khoroji is ByVal and is overwritten here. The value a caller passes in is never read,
         ' and the caller's variable stays unchanged.
-        khoroji = CDbl(khorojiMabna) / mabna
+        khoroji = khorojiMabna / mabna
         Return khoroji
     End Function
 
@@ -197,12 +197,12 @@ Public Class GerftanAzmoonRavanshenasy
     ''' into 100-character lines. Example: 250 characters give lines of 100, 100 and 50.
     ''' </summary>
     Private Sub BarresyBarayToolTip(ByVal lbl As Label, ByVal shomareh As String)
-        Dim karbarLen, e As Integer
+        Dim tolMatn, e As Integer
         Dim full_matn As String = Nothing
-        karbarLen = Len(lbl.Tag)
+        tolMatn = Len(lbl.Tag)
 
-        If karbarLen > lenGozineh Then
-            For e = 1 To karbarLen Step 100
+        If tolMatn > lenGozineh Then
+            For e = 1 To tolMatn Step 100
                 If e = 1 Then
                     full_matn = Mid(lbl.Tag, e, 100)
                 Else
@@ -295,17 +295,17 @@ Public Class GerftanAzmoonRavanshenasy
             lblQuiz.Text = lblQuestion.Tag & "."
         End If
         Dim valueArray_javab() As String
-        Dim azmoonerArray() As String
+        Dim emtiazRamzi() As String
         Dim emtiaz As String = Nothing
         Dim javab As String = Nothing
         ' Each choice's score is its Value entry decoded in base selection. The list must have at
         ' least selection entries or the index throws.
-        azmoonerArray = Split(ReadXML.ReadNode("//" & NamLatinAzmoon & "//" & NamLatinAzmoon & shomareh & "//Value"), ",")
+        emtiazRamzi = Split(ReadXML.ReadNode("//" & NamLatinAzmoon & "//" & NamLatinAzmoon & shomareh & "//Value"), ",")
         For selection_jadid = 0 To selection - 1
             If selection_jadid = 0 Then
-                javab = mabna_dah(azmoonerArray(selection_jadid), selection, emtiaz)
+                javab = mabna_dah(emtiazRamzi(selection_jadid), selection, emtiaz)
             Else
-                javab = javab & "," & mabna_dah(azmoonerArray(selection_jadid), selection, emtiaz)
+                javab = javab & "," & mabna_dah(emtiazRamzi(selection_jadid), selection, emtiaz)
             End If
         Next selection_jadid
 
@@ -414,7 +414,7 @@ Public Class GerftanAzmoonRavanshenasy
         ' Checks again because this method is also reached from the result button while questions
         ' are still open.
         If sotonSoalKhali = "" Then
-            'Phase2:ezafe shod: Read khorojie karbar
+            'Read khorojie karbar
             PanelNatijehAzmoon.Visible = True
             PanelNatijehAzmoon.BringToFront()
             Dim emtiaz_khoroji_karbar As Integer
@@ -448,9 +448,7 @@ Public Class GerftanAzmoonRavanshenasy
             ' The list ends with a separator, which is trimmed before showing. The user is then
             ' taken to the first unanswered question.
             MsgBox("لطفا به سوال " & Mid(sotonSoalKhali, 1, Len(sotonSoalKhali) - 1) & " پاسخ دهید", vbMsgBoxRight, "توجه")
-            Dim soalTakRa As String()
-            soalTakRa = Split(sotonSoalKhali, "و")
-            lblQuestion.Tag = soalTakRa(0)
+            lblQuestion.Tag = Split(sotonSoalKhali, "و")(0)
             Soal(lblQuestion.Tag)
         End If
     End Sub
@@ -526,11 +524,11 @@ Public Class GerftanAzmoonRavanshenasy
     End Sub
 
     Private Sub lblQuestion_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblQuestion.MouseEnter
-        Dim karbarLen, e_x As Integer
+        Dim tolMatn, e_x As Integer
         Dim full_matn As String = ""
-        karbarLen = Len(matn_soal)
-        If karbarLen > 240 Then
-            For e_x = 1 To karbarLen Step 100
+        tolMatn = Len(matn_soal)
+        If tolMatn > 240 Then
+            For e_x = 1 To tolMatn Step 100
                 If e_x = 1 Then
                     full_matn = Mid(matn_soal, e_x, 100)
                 Else
