@@ -17,10 +17,10 @@ Public Class SafhehyNokhost
         lblTip.Text = ReadXML.ReadNode("/details/details1/title")
         ' tedad is the number of detailsN entries. Both arrows keep it as the upper bound for
         ' wrapping.
-        Dim x As String = ReadXML.ReadNode("/details/info/tedad")
-        picBady.Tag = x
-        picGhably.Tag = x
-        x = Nothing
+        Dim Tedad As String = ReadXML.ReadNode("/details/info/tedad")
+        picBady.Tag = Tedad
+        picGhably.Tag = Tedad
+        Tedad = Nothing
 
     End Sub
     Private Sub PakhshSeda()

@@ -148,8 +148,7 @@ Public Class frmMain
         TopMost = My.Settings.OnTop
         Me.ResizeRedraw = True
         ' Sets the keyboard to Persian so text typed into the pages is entered in Persian.
-        Dim LankListFa As System.Globalization.CultureInfo = New System.Globalization.CultureInfo("fa-IR")
-        System.Windows.Forms.InputLanguage.CurrentInputLanguage = System.Windows.Forms.InputLanguage.FromCulture(LankListFa)
+        System.Windows.Forms.InputLanguage.CurrentInputLanguage = System.Windows.Forms.InputLanguage.FromCulture(New System.Globalization.CultureInfo("fa-IR"))
         Makhfy()
         SafhehyNokhost1.AmadehSazi()
         btnSafhehyNokhost.BackgroundImage = My.Resources.picbtnSafheyNokhostMouseMove
